@@ -281,7 +281,7 @@ Public Class EmarkerForm
                 ' Only the marshalled size of CABLE_INFO is read, and any bytes past it are
                 ' ignored. ReadByte returns -1 at end of file, and converting that to Byte throws
                 ' OverflowException, so a file shorter than the structure aborts the load.
-                ReDim readdata(Marshal.SizeOf(GetType(HID_DATA.CABLE_INFO)) - 1)
+                ReDim readdata(Marshal.SizeOf(GetType(CABLE_INFO)) - 1)
                 For i As Integer = 0 To readdata.Length - 1
                     readdata(i) = fs.ReadByte
                 Next

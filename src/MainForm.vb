@@ -118,7 +118,7 @@ Partial Public Class MainForm
         CloseMessageBox()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The steps depend on this order, since UI_Event_Init resets labels that MainForm_Init
         ' sets up. An exception skips every later step, such as starting the workers, and is only
         ' printed.
@@ -140,7 +140,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             BrowserSetting(WebBrowser1, False)
             If PlugIN_Flag = ConnectType.CST_APROM Then
@@ -158,7 +158,7 @@ Partial Public Class MainForm
         End
     End Sub
 
-    Private Sub MainForm_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub MainForm_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Visible = True Then
             ' In PCBA_Version the main form hides itself each time it becomes visible and shows
             ' PCBA_Form in its place.

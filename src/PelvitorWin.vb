@@ -63,6 +63,7 @@ Module Extensions
     ''' is none. A combined flags value or an undefined value names no single field, so the lookup
     ''' fails and the catch returns an empty string.
     ''' </summary>
+    <Runtime.CompilerServices.Extension()>
     Public Function GetEnumDescription(EnumConstant As [Enum]) As String
         ' Flag As Reflection
         Try

@@ -13,6 +13,18 @@ Public Class VenCheckForm
         InitializeComponent()
         AddHandler BTN_Get_EngineerCode.Click, AddressOf BTN_Get_EngineerCode_Click
     End Sub
+    ''' <summary>
+    ''' Asks the tester for its last adapter record; MainForm adds it here when it comes back
+    ''' (TestFlag 0 marks the answer as this request's, not a test's).
+    ''' </summary>
+    Private Sub BTN_Get_EngineerCode_Click(sender As Object, e As EventArgs)
+        If MainForm.PlugIN_Flag <> ConnectType.CST_APROM Then
+            MainForm.Msg_Box("未連線")
+            Return
+        End If
+        MainForm.TestFlag = 0
+        MainForm.g_USB.SetWriteEvent(Sub() MainForm.g_USB.WriteData(CMD.SEND_GET_AdatperData, Nothing))
+    End Sub
     Private Sub UpdateCount()
         LB_TestCount.Text = AD_TestInfo.Count
     End Sub
@@ -287,7 +299,7 @@ Public Class VenCheckForm
             ' box.
             Dim Slice_Str = Tmp_Code.Split(" ")
             Dim Code_List As New List(Of Byte)
-            For Each Str In Slice_Str
+            For Each Str As String In Slice_Str
                 Code_List.Add(Convert.ToByte(Str, 16))
             Next
             Fac_Code = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(Code_List)
@@ -543,7 +555,7 @@ Public Class VenCheckForm
         Try
             Dim Slice_Str = Tmp_Code.Split(" ")
             Dim Code_List As New List(Of Byte)
-            For Each Str In Slice_Str
+            For Each Str As String In Slice_Str
                 Code_List.Add(Convert.ToByte(Str, 16))
             Next
             Fac_Code = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(Code_List)

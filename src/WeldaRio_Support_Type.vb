@@ -28,7 +28,7 @@ End Enum
 Public Enum Factory_Type
     NONE
     Shenzhen
-    JuXin
+    ZendaVo
 End Enum
 
 ''' <summary>
@@ -54,12 +54,16 @@ Enum FirmeUpdare_State
 End Enum
 
 ''' <summary>
-''' This starts at 1, so a zero result matches no member.
+''' The tester's answer to FIRMWARE_UP. This starts at 1, so a zero result matches no member.
+''' The FW_ names are the ones BW_FWUpdate reads.
 ''' </summary>
-Enum Firm_Result_Type
+Enum FW_RSP As Byte
     FW_ASK_ISOLD = 1
     FW_ASK_ISNEW = 2
     FW_ASK_CYPT_FAIL = 3
+    FW_GO_BOOT = FW_ASK_ISOLD
+    FW_VERSION_ERR = FW_ASK_ISNEW
+    FW_FORMAT_ERR = FW_ASK_CYPT_FAIL
 End Enum
 
 Enum RW_TYPE

@@ -38,6 +38,22 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("NONE")>  _
+        Public ReadOnly Property Factory_Mode() As Global.WeldaRio.Factory_Type
+            Get
+                Return CType(Me("Factory_Mode"),Global.WeldaRio.Factory_Type)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public ReadOnly Property PCBA_Version() As Boolean
+            Get
+                Return CType(Me("PCBA_Version"),Boolean)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,336 @@
+Imports System.ComponentModel
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+
+    Public AD_INFO As Adapter_INFO = StructureInit(Of Adapter_INFO)()
+    Public C_INFO As New CABLE_INFO_OBJ
+    Public AP_PD_INFO As New PD_INFO_OBJ
+    Public AD_Test_Log As STR_Adapter_Test_Log = StructureInit(Of STR_Adapter_Test_Log)()
+    Public AD_ERR_INFO As STR_AD_ERR_INFO = StructureInit(Of STR_AD_ERR_INFO)()
+    Public AD_PageMask As Byte
+    Public TestFlag As Byte
+    Public ReportChk As Boolean
+    Public USB_PRINTF_EN As Boolean
+    Public gSerialNumber As UInteger
+    Public gMFG_DATE As UInteger
+    Public gSALLS_DATE As UInteger
+    Public gHD_Ver As UInteger
+    Public T_MSEC As Long
+    Public AutoCheckWebVersion As Boolean
+    Public PCBA_Version As Boolean
+    Public Console_Page As TabPage
+    Public VenderForm As VenCheckForm
+    Public EngForm As EnginerringForm
+
+    Private sNumber() As Image
+    Private sADNumber() As Image
+    Private This_Color As Color = Color.White
+    Private Active_Color As Color = Color.Gray
+    Private NoActive_Color As Color = Color.FromArgb(64, 64, 64)
+    Private OPV_Padding As New Padding(3, 3, 3, 3)
+    Private PD_SupVolt_Name As String = "TB_PD_SupVolt"
+    Private PD_OpenVolt_Name As String = "TB_PD_OpenVolt"
+    Private QC_SupVolt_Name As String = "TB_QC_SupVolt"
+    Private QC_OpenVolt_Name As String = "TB_QC_OpenVolt"
+    Private QC_SupVolt_Arr() As String = {"5 V", "9 V", "12 V", "20 V"}
+
+    Private Const BrowserKeyPath As String = "\Software\Microsoft\Internet Explorer\Main\FeatureControl\FEATURE_BROWSER_EMULATION"
+    Private Const WebSideURL As String = "http://www.example.com/"
+    Private Const UpdateURL As String = "http://www.example.com/update"
+
+    ''' <summary>
+    ''' The update commands that BW_FWUpdate sends, by their place in CMD.
+    ''' </summary>
+    Enum EP_Def As Byte
+        CMD_UPDATE_FIRMWARE = CMD.FIRMWARE_UP
+        CMD_UPDATE_FW_DATA = CMD.FIRMWARE_DATA
+        CMD_UPDATE_SaleDate = CMD.SEND_WRITE_SALES_DATE
+        CMD_UPDATE_FA_DATA = CMD.SEND_Flash_Write
+        CMD_UPDATE_FA_WRITE = CMD.SEND_Flash_Write_Data
+    End Enum
+
+    Public Sub New()
+        AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf OnAssemblyResolve
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private Sub MainForm_Init()
+        Dim Res = My.Resources.ResourceManager
+        sNumber = New Image(9) {}
+        sADNumber = New Image(9) {}
+        For idx = 0 To 9
+            sNumber(idx) = Res.GetObject("_" & idx)
+            sADNumber(idx) = Res.GetObject("Score_" & idx)
+        Next
+        Factory_Mode = My.Settings.Factory_Mode
+        PCBA_Version = My.Settings.PCBA_Version
+        ' The Shenzhen station burns every tester it sees and writes today as its sales date.
+        ForceBurn = (Factory_Mode = Factory_Type.Shenzhen)
+        ForceUpdateSaleDate = ForceBurn
+        NowDate = CUInt(Now.ToString("yyyyMMdd"))
+        PCBAFastBurn = (Factory_Mode = Factory_Type.ZendaVo)
+        AutoCheckWebVersion = (Factory_Mode = Factory_Type.NONE)
+        VenderForm = New VenCheckForm
+        EngForm = New EnginerringForm
+        Console_Page = PrintConsole
+        PlugIN_Flag = ConnectType.CST_NONE
+        gM_Ver = New Firmware_Version
+        gM_Flash_Ver = New Firmware_Version
+        ' The versions of the images this program carries (APROM_s1 and Flash).
+        gS_Ver = ToVersion(BitConverter.ToUInt32(My.Resources.APROM_s1, 0))
+        gS_Flash_Ver = ToVersion(&H18050701UI)
+        FW_INFO = New Byte(12) {}
+        UI_SW_Version_Update(My.Application.Info.Version.ToString, "2024/05/07")
+        Try
+            WebBrowser1 = New WebBrowser
+            WebBrowser1.ScriptErrorsSuppressed = True
+            BrowserSetting(WebBrowser1, True)
+        Catch ex As Exception
+            Debug.Print(ex.ToString)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The inverse of Firmware_Version.GetLong.
+    ''' </summary>
+    Private Function ToVersion(ByVal Packed As UInt32) As Firmware_Version
+        Dim Ver As New Firmware_Version
+        Try
+            Ver.tDate = New Date(2000 + (Packed >> 24), (Packed >> 16) And &HFF, (Packed >> 8) And &HFF)
+        Catch ex As ArgumentOutOfRangeException
+        End Try
+        Ver.B = Packed And &HFF
+        Return Ver
+    End Function
+
+    Private Function DateText(ByVal Value As UInteger) As String
+        Return String.Format("{0}/{1:00}/{2:00}", Value \ 10000, Value \ 100 Mod 100, Value Mod 100)
+    End Function
+
+    ''' <summary>
+    ''' Runs Action on the UI thread through the read worker's ProgressChanged.
+    ''' </summary>
+    Private Sub ToUI(ByVal Action As Action)
+        BackgroundRead.ReportProgress(0, Action)
+    End Sub
+
+    Private Sub BackgroundRead_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundRead.ProgressChanged
+        Try
+            DirectCast(e.UserState, Action).Invoke()
+        Catch ex As Exception
+            Debug.Print(ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub USB_Event_Init()
+        g_USB.ReadEventAdd(CMD.CONNECT_ASK, AddressOf RCV_Connect)
+        g_USB.ReadEventAdd(CMD.SEND_READ_INFO_ASK, AddressOf RCV_ReadInfo)
+        g_USB.ReadEventAdd(CMD.FIRMWARE_UP_ASK, Sub(RBuf)
+                                                    g_FW_RSP = RBuf(3)
+                                                    g_UpdateWaitRSP = False
+                                                End Sub)
+        g_USB.ReadEventAdd(CMD.SEND_Flash_Write_ASK, Sub(RBuf) g_UpdateWaitRSP = False)
+        g_USB.ReadEventAdd(CMD.SEND_WRITE_SALES_DATE_ASK, Sub(RBuf) g_UpdateSaleDateRSP = True)
+    End Sub
+
+    ''' <summary>
+    ''' Connect answer: byte 3 is the running image as MF001_ConnectType, bytes 4..7 the firmware
+    ''' version and 8..11 the flash version, each packed as Firmware_Version.GetLong.
+    ''' </summary>
+    Private Sub RCV_Connect(ByVal RBuf() As Byte)
+        gM_Ver = ToVersion(BitConverter.ToUInt32(RBuf, 4))
+        gM_Flash_Ver = ToVersion(BitConverter.ToUInt32(RBuf, 8))
+        PlugIN_Flag = [Enum].Parse(GetType(ConnectType), CType(RBuf(3), MF001_ConnectType).ToString)
+        Dim State As String = If(PlugIN_Flag = ConnectType.CST_LDROM, "连线状态：Bootloader", "连线状态：已连线")
+        ToUI(Sub()
+                 Select Case Factory_Mode
+                     Case Factory_Type.Shenzhen
+                         TB_ConnectState_ForceBurn.Text = State
+                         TB_Version_ForceBurn.Text = "固件版本：" + gM_Ver.GetString
+                     Case Factory_Type.ZendaVo
+                         PCBA_Form.ConnectVersionUpdate(gM_Ver)
+                     Case Else
+                         TB_ConnectState.Text = State
+                         TB_Version.Text = "固件版本：" + gM_Ver.GetString
+                 End Select
+             End Sub)
+        If PlugIN_Flag = ConnectType.CST_APROM Then
+            g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_READ_INFO, Nothing))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Device info answer: serial number, manufacturing date, sales date (dates as yyyyMMdd) and
+    ''' hardware version, four bytes each from byte 3.
+    ''' </summary>
+    Private Sub RCV_ReadInfo(ByVal RBuf() As Byte)
+        gSerialNumber = BitConverter.ToUInt32(RBuf, 3)
+        gMFG_DATE = BitConverter.ToUInt32(RBuf, 7)
+        gSALLS_DATE = BitConverter.ToUInt32(RBuf, 11)
+        gHD_Ver = BitConverter.ToUInt32(RBuf, 15)
+        ToUI(Sub()
+                 Select Case Factory_Mode
+                     Case Factory_Type.Shenzhen
+                         LB_SALLS_ForceBurn.Text = "出厂日期：" + DateText(gSALLS_DATE)
+                     Case Factory_Type.ZendaVo
+                         PCBA_Form.LB_SN_Text(gSerialNumber)
+                         PCBA_Form.LB_MFG_Text(DateText(gMFG_DATE))
+                         PCBA_Form.LB_SALLSN_Text(DateText(gSALLS_DATE))
+                         PCBA_Form.LB_HD_VER_Text(gHD_Ver)
+                     Case Else
+                         LB_SN.Text = gSerialNumber
+                         LB_MFG_DATE.Text = DateText(gMFG_DATE)
+                         LB_SALLS_DATE.Text = DateText(gSALLS_DATE)
+                         LB_HD_VER.Text = gHD_Ver
+                 End Select
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Asks the tester that is now selected which image it runs.
+    ''' </summary>
+    Private Sub SW_ConnectDeviceInit()
+        g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.CONNECT_CHK, Nothing))
+    End Sub
+
+    Private Sub BackgroundRead_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundRead.DoWork
+        Do Until BackgroundRead.CancellationPending
+            Try
+                If IsNothing(g_USB.HidPIC18) Then
+                    Dim Device As ConnectDevice = g_USB.CheckConnectDevice()
+                    If Device = ConnectDevice.NONE Then
+                        Threading.Thread.Sleep(200)
+                    ElseIf Device <> SW_ConnectDeviece Then
+                        Main_SW_ConnectDeviceChange(Device)
+                    Else
+                        SW_ConnectDeviceInit()
+                    End If
+                Else
+                    Dim RBuf() As Byte = g_USB.ReadData()
+                    If RBuf.Length > 3 Then
+                        g_USB.Do_ReadEvent(RBuf)
+                    ElseIf Not g_USB.Exists() Then
+                        ' The tester is gone: forget it and look for it again.
+                        g_USB.HidPIC18 = Nothing
+                        PlugIN_Flag = ConnectType.CST_NONE
+                        ToUI(AddressOf MainFrom_UI_Reset)
+                    End If
+                End If
+            Catch ex As Exception
+                Debug.Print(ex.ToString)
+            End Try
+        Loop
+    End Sub
+
+    Private Sub BackgroundWrite_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWrite.DoWork
+        Do Until BackgroundWrite.CancellationPending
+            g_USB.Do_WriteEvent()
+            If FW_UPDATE_FLAG Then BW_FWUpdate()
+            Threading.Thread.Sleep(1)
+        Loop
+    End Sub
+
+    Private Sub BackgroundWrite_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWrite.ProgressChanged
+        Select Case e.ProgressPercentage
+            Case WBK_Report.PROGRAM_BAR
+                Dim Percent As Integer = Math.Min(100, CInt(e.UserState))
+                Select Case Factory_Mode
+                    Case Factory_Type.Shenzhen
+                        TB_ProgressBar_ForceBurn.Value = Percent
+                        TB_Percent_ForceBurn.Text = Percent & "%"
+                    Case Factory_Type.ZendaVo
+                        PCBA_Form.ProgressBarValue(Percent)
+                        PCBA_Form.ProgressPercentText(Percent & "%")
+                    Case Else
+                        TB_ProgressBar.Value = Percent
+                        TB_Percent.Text = Percent & "%"
+                End Select
+            Case WBK_Report.FWUpdate
+                Select Case e.UserState
+                    Case FirmeUpdare_State.FW_Init
+                        VisibleProgressBar(True)
+                    Case FirmeUpdare_State.FW_Error
+                        VisibleProgressBar(False)
+                        Msg_Box(g_Message)
+                    Case FirmeUpdare_State.FW_Done
+                        VisibleProgressBar(False)
+                        Msg_Box("固件更新完成")
+                End Select
+        End Select
+    End Sub
+
+    Private Sub VisibleProgressBar(ByVal EN As Boolean)
+        Select Case Factory_Mode
+            Case Factory_Type.Shenzhen
+                TB_ProgressBar_ForceBurn.Value = 0
+                TB_ProgressBar_ForceBurn.Visible = EN
+                TB_Percent_ForceBurn.Visible = EN
+            Case Factory_Type.ZendaVo
+                PCBA_Form.ProgressBarValue(0)
+                PCBA_Form.ProgressBarVisible(EN)
+                PCBA_Form.ProgressPercentVisible(EN)
+            Case Else
+                TB_ProgressBar.Value = 0
+                TB_ProgressBar.Visible = EN
+                TB_Percent.Visible = EN
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Closes a message box that is still waiting for an answer about a tester that is gone.
+    ''' </summary>
+    Private Sub CloseMessageBox()
+        If DispMSG = False Then Return
+        Try
+            Dim hWnd As Integer = WinAPI.FindWindow(Nothing, My.Application.Info.Title)
+            If hWnd <> 0 Then WinAPI.PostMessage(hWnd, WinAPI.WM_CLOSE, 0, 0)
+        Catch ex As Exception
+            ' No user32 here: the message box is a form of its own.
+            For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList
+                If Box.GetType.Name.Contains("MessageBox") Then Box.Close()
+            Next
+        End Try
+    End Sub
+
+    Private Sub BW_SEND_TEST()
+        g_USB.WriteData(CMD.SEND_TEST, New Byte() {TestFlag})
+    End Sub
+
+    Private Sub BW_SEND_LOG_PRINT()
+        g_USB.WriteData(CMD.SEND_LOG_PRINT, New Byte() {If(USB_PRINTF_EN, 1, 0)})
+    End Sub
+
+    Private Sub BW_SEND_WRITE_MFG_DATE()
+        g_USB.WriteData(CMD.SEND_WRITE_MFG_DATE, BitConverter.GetBytes(CUInt(Now.ToString("yyyyMMdd"))))
+    End Sub
+
+    ''' <summary>
+    ''' Shows a code as the space-separated hex that the engineering windows read back.
+    ''' </summary>
+    Private Function CodeText(ByVal Code() As Byte) As String
+        Return String.Join(" ", Code.Select(Function(B) B.ToString("X2")))
+    End Function
+
+    Private Sub Set_CableEngineerCode(ByVal Code() As Byte)
+        TB_CableEngineerCode.Text = CodeText(Code)
+    End Sub
+
+    Private Sub Set_AdapterEngineerCode(ByVal Code() As Byte)
+        TB_AdapterEngineerCode.Text = CodeText(Code)
+    End Sub
+
+End Class
