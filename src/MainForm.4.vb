@@ -214,7 +214,11 @@ Partial Public Class MainForm
                     Dim Device As ConnectDevice = g_USB.CheckConnectDevice()
                     If Device = ConnectDevice.NONE Then
                         Threading.Thread.Sleep(200)
-                    ElseIf Device <> SW_ConnectDeviece Then
+                        Continue Do
+                    End If
+                    ' Opened here, so that no write opens it (hid.dll is not to be had here).
+                    g_USB.HidPIC18.OpenDevice()
+                    If Device <> SW_ConnectDeviece Then
                         Main_SW_ConnectDeviceChange(Device)
                     Else
                         SW_ConnectDeviceInit()

@@ -67,8 +67,9 @@ Partial Public Class MainForm
         ' CreateBrowserKey puts the hive name in front of BrowserKeyPath, so the path must start
         ' with a separator; Substring(1) drops it to make a path relative to CurrentUser.
         Dim regkey As RegistryKey = Registry.CurrentUser.OpenSubKey(BrowserKeyPath.Substring(1), True)
-        ' With False, DeleteValue does nothing when the value is already gone.
-        regkey.DeleteValue(Process.GetCurrentProcess.ProcessName + ".exe", False)
+        ' With False, DeleteValue does nothing when the value is already gone; when CreateBrowserKey
+        ' wrote nothing the key may be missing too.
+        regkey?.DeleteValue(Process.GetCurrentProcess.ProcessName + ".exe", False)
     End Sub
 
     Public Sub BrowserSetting(ByVal Browser As WebBrowser, ByVal EN As Boolean)
