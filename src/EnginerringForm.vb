@@ -247,6 +247,8 @@ Public Class EnginerringForm
     ''' </summary>
     Public Sub DecreptData_ToUI(ByVal NumHashData() As Byte)
         Dim TempHashCode As New Adapter_TypeDefine.FactoryCode
+        ' A code is shorter than FactoryCode, whose Data holds up to 1000 bytes: the rest reads as zero.
+        ReDim Preserve NumHashData(Math.Max(NumHashData.Length, Runtime.InteropServices.Marshal.SizeOf(TempHashCode)) - 1)
         TempHashCode = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(NumHashData)
         InfoToUI(StructureConverter.FromByte(Of CABLE_INFO)(EngineeringCode_Define.EngineeringDecrypt(TempHashCode).Data))
     End Sub
@@ -272,6 +274,8 @@ Public Class EnginerringForm
             DataArray(i) = Convert.ToByte(StrToBytes(i), 16)
         Next
 
+        ' A code is shorter than FactoryCode, whose Data holds up to 1000 bytes: the rest reads as zero.
+        ReDim Preserve DataArray(Math.Max(DataArray.Length, Runtime.InteropServices.Marshal.SizeOf(TempHashCode)) - 1)
         TempHashCode = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(DataArray)
         Me.Tmp_C_INFO = StructureConverter.FromByte(Of CABLE_INFO)(EngineeringCode_Define.EngineeringDecrypt(TempHashCode).Data)
         Me.InfoToUI(Me.Tmp_C_INFO)

@@ -24,6 +24,16 @@ Partial Public Class MainForm
     Public Console_Page As TabPage
     Public VenderForm As VenCheckForm
     Public EngForm As EnginerringForm
+    ''' <summary>
+    ''' The last E-marker cable's V2 and V3 dumps, for the fail report.
+    ''' </summary>
+    Public EM_V2_Data As Byte()
+    Public EM_V3_Data As Byte()
+    Private Cable_Code As Byte()
+    ''' <summary>
+    ''' The SEND_USB_DATA_RES packets gathered so far, by data type and index.
+    ''' </summary>
+    Private USB_Packets As New Dictionary(Of USB_DataType, Byte()())
 
     Private sNumber() As Image
     Private sADNumber() As Image
@@ -145,6 +155,7 @@ Partial Public Class MainForm
                                                 End Sub)
         g_USB.ReadEventAdd(CMD.SEND_Flash_Write_ASK, Sub(RBuf) g_UpdateWaitRSP = False)
         g_USB.ReadEventAdd(CMD.SEND_WRITE_SALES_DATE_ASK, Sub(RBuf) g_UpdateSaleDateRSP = True)
+        g_USB.ReadEventAdd(CMD.SEND_USB_DATA_RES, AddressOf RCV_USB_Data)
     End Sub
 
     ''' <summary>
@@ -311,7 +322,41 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BW_SEND_TEST()
+        USB_Packets.Clear()
+        If TestFlag = 1 Then
+            EM_V2_Data = Nothing
+            EM_V3_Data = Nothing
+        End If
         g_USB.WriteData(CMD.SEND_TEST, New Byte() {TestFlag})
+    End Sub
+
+    ''' <summary>
+    ''' One packet of a result: kept by its index, answered, and once all of its type have come the
+    ''' whole structure is handed on.
+    ''' </summary>
+    Private Sub RCV_USB_Data(ByVal RBuf() As Byte)
+        Dim Packet As USB_Packet = StructureConverter.FromByte(Of USB_Packet)(RBuf, 3)
+        g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_USB_DATA_ASK, New Byte() {Packet.DataType, Packet.Index}))
+        Dim Parts()() As Byte = Nothing
+        If Not USB_Packets.TryGetValue(Packet.DataType, Parts) OrElse Parts.Length <> Packet.Length Then
+            Parts = New Byte(Packet.Length - 1)() {}
+            USB_Packets(Packet.DataType) = Parts
+        End If
+        Parts(Packet.Index) = Packet.Data.Take(Packet.Size).ToArray
+        If Parts.Any(Function(Part) Part Is Nothing) Then Return
+        USB_Packets.Remove(Packet.DataType)
+        USB_Data_Done(Packet.DataType, Parts.SelectMany(Function(Part) Part).ToArray)
+    End Sub
+
+    Private Sub USB_Data_Done(ByVal DataType As USB_DataType, ByVal Data() As Byte)
+        Select Case DataType
+            Case USB_DataType.USB_DTP_C_INFO
+                ToUI(Sub() Cable_InfoToUI(Data))
+            Case USB_DataType.USB_DTP_E_V2_INFO
+                EM_V2_Data = Data
+            Case USB_DataType.USB_DTP_E_V3_INFO
+                EM_V3_Data = Data
+        End Select
     End Sub
 
     Private Sub BW_SEND_LOG_PRINT()
@@ -330,7 +375,27 @@ Partial Public Class MainForm
     End Function
 
     Private Sub Set_CableEngineerCode(ByVal Code() As Byte)
+        Cable_Code = Code
         TB_CableEngineerCode.Text = CodeText(Code)
+    End Sub
+
+    Private Sub BTN_CopyCode_Click(sender As Object, e As EventArgs) Handles BTN_CopyCode.Click
+        If TB_CableEngineerCode.Text = "" Then Return
+        Clipboard.SetText(TB_CableEngineerCode.Text)
+        Msg_Box("複製成功")
+    End Sub
+
+    ''' <summary>
+    ''' Opens the engineering window on the current code, or the E-marker viewer after an E-marker
+    ''' cable, which has no code.
+    ''' </summary>
+    Private Sub TB_CableEngineerCode_Click(sender As Object, e As EventArgs) Handles TB_CableEngineerCode.Click
+        If C_INFO.obj.E_Marker_PD_Ver Then
+            EmarkerForm.Show()
+            Return
+        End If
+        EngForm.Show()
+        If TB_CableEngineerCode.Text <> "" Then EngForm.DecreptData_ToUI(Cable_Code)
     End Sub
 
     Private Sub Set_AdapterEngineerCode(ByVal Code() As Byte)

@@ -302,6 +302,8 @@ Public Class VenCheckForm
             For Each Str As String In Slice_Str
                 Code_List.Add(Convert.ToByte(Str, 16))
             Next
+            ' A code is shorter than FactoryCode, whose Data holds up to 1000 bytes: the rest reads as zero.
+            Code_List.AddRange(New Byte(Math.Max(0, Marshal.SizeOf(Fac_Code) - Code_List.Count) - 1) {})
             Fac_Code = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(Code_List)
             ' The FactoryCode must be decrypted before its Data field is read as Adapter_INFO. The
             ' steps go in this order: parse the bytes, wrap them, decrypt, then unwrap.
@@ -558,6 +560,8 @@ Public Class VenCheckForm
             For Each Str As String In Slice_Str
                 Code_List.Add(Convert.ToByte(Str, 16))
             Next
+            ' A code is shorter than FactoryCode, whose Data holds up to 1000 bytes: the rest reads as zero.
+            Code_List.AddRange(New Byte(Math.Max(0, Marshal.SizeOf(Fac_Code) - Code_List.Count) - 1) {})
             Fac_Code = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(Code_List)
             Fac_Code = EngineeringCode_Define.EngineeringDecrypt(Fac_Code)
             ' Decoded as Factory_AD_INFO and only displayed. It is not added to the test list.

@@ -150,9 +150,48 @@ Public Class Tester
             Case &H66   ' SEND_READ_INFO
                 Send(&H67, Number("Serial"), Number("MfgDate"), Number("SalesDate"), Number("HwVersion"))
             Case &HE1   ' SEND_USB_DATA_ASK: the program has a packet
+            Case &H20   ' SEND_TEST: 1 cable, 2 adapter; each result goes out as it is in the folder
+                If Data(0) = 1 Then
+                    SendResult(2, "E_V2.bin")
+                    SendResult(3, "E_V3.bin")
+                    SendResult(0, "CABLE_INFO.bin")
+                Else
+                    SendResult(8, "AD_Test_Log.bin")
+                    SendResult(7, "AD_ERR_INFO.bin")
+                    SendResult(5, "PD_INFO.bin")
+                    SendResult(4, "Adapter_INFO.bin")
+                End If
+            Case &HE2   ' SEND_GET_AdatperData: the last adapter record
+                SendResult(4, "Adapter_INFO.bin")
+            Case &HFA, &HFB, &HFC   ' uploads in 60-byte slices: slice index, then 59 bytes
+                SyncLock Uploads
+                    If Data(0) = 0 OrElse Not Uploads.ContainsKey(Command) Then Uploads(Command) = New List(Of Byte)
+                    Uploads(Command).AddRange(Data.Skip(1).Take(59))
+                    LastUpload = Now
+                End SyncLock
             Case Else
                 Log(String.Format("cmd={0:X2} data={1}", Command, BitConverter.ToString(Data)))
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Writes each upload to the folder and sends it back as a result. A real tester judges the
+    ''' uploaded record again; the stand-in cannot, and answers with the record as it came.
+    ''' </summary>
+    Private Sub UploadDone()
+        SyncLock Uploads
+            UploadsDone()
+        End SyncLock
+    End Sub
+
+    Private Sub UploadsDone()
+        For Each Upload In Uploads
+            Dim Name As String = If(Upload.Key = &HFA, "RCV_TEST_INFO", If(Upload.Key = &HFB, "RCV_AD_INFO", "RCV_PD_INFO"))
+            File.WriteAllBytes(Path.Combine(Folder, Name & ".bin"), Upload.Value.ToArray)
+            Log(Name & " received; sent back as it came (the stand-in does not judge it)")
+            SendResult(If(Upload.Key = &HFA, 0, If(Upload.Key = &HFB, 4, 5)), Upload.Value.ToArray)
+        Next
+        Uploads.Clear()
     End Sub
 
     ''' <summary>
@@ -163,6 +202,7 @@ Public Class Tester
         Do While IsPlugged()
             Dim Report() As Byte = Nothing
             If Reports.TryDequeue(Report) Then Return Report
+            If Uploads.Count > 0 AndAlso Now > LastUpload.AddMilliseconds(150) Then UploadDone()
             If NextImage <> 0 Then
                 Image = NextImage
                 NextImage = 0

@@ -9,21 +9,29 @@ Public Module UI
     Public ReadOnly TesterDir As String = Path.Combine(Path.GetTempPath(), "weldario-tester-" & Process.GetCurrentProcess.Id)
     Private Pump As Control
     Private Started As Boolean
+    Private ReadOnly Answers As New Queue(Of String)
+    ''' <summary>
+    ''' The text of every message box the program showed, in order.
+    ''' </summary>
+    Public ReadOnly Messages As New List(Of String)
 
     ''' <summary>
     ''' Starts the UI thread and the main window once, with the stand-in tester plugged in.
     ''' </summary>
-    Private Sub Start()
+    Public Sub Start()
         If Started Then Return
         Started = True
         Directory.CreateDirectory(TesterDir)
         Environment.SetEnvironmentVariable("TESTER_DIR", TesterDir)
-        Plug("Model=MF001", "Image=APROM", "Firmware=2024.1.2.1", "Flash=2024.5.7.1", "Serial=100234", "MfgDate=20240102", "SalesDate=20240315", "HwVersion=3")
+        Plug("Model=MF001", "Image=APROM", "Firmware=2024.5.7.3", "Flash=2024.5.7.1", "Serial=100234", "MfgDate=20240102", "SalesDate=20240315", "HwVersion=3")
         Dim Ready As New ManualResetEvent(False)
         Dim Thread As New Thread(Sub()
                                      Dim Control As New Control
                                      Control.CreateControl()
                                      Pump = Control
+                                     Dim Timer As New Windows.Forms.Timer With {.Interval = 100}
+                                     AddHandler Timer.Tick, AddressOf AnswerDialogs
+                                     Timer.Start()
                                      Ready.Set()
                                      Application.Run()
                                  End Sub)
@@ -56,7 +64,7 @@ Public Module UI
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean))
         Dim Limit = Now.AddSeconds(10)
         Do Until Run(Condition)
-            If Now > Limit Then Throw New TimeoutException("condition not met")
+            If Now > Limit Then Throw New TimeoutException("condition not met; messages: " & String.Join(" | ", Messages))
             Thread.Sleep(50)
         Loop
     End Sub
@@ -68,6 +76,47 @@ Public Module UI
         Start()
         File.WriteAllLines(Path.Combine(TesterDir, "tester.ini"), Settings)
         File.Delete(Path.Combine(TesterDir, "unplugged"))
+    End Sub
+
+    ''' <summary>
+    ''' The answers a user would give the next input boxes and file dialogs, in order; Nothing
+    ''' cancels. A message box is read into Messages and closed with OK.
+    ''' </summary>
+    Public Sub Answer(ParamArray Texts() As String)
+        SyncLock Answers
+            For Each Reply In Texts
+                Answers.Enqueue(Reply)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AnswerDialogs(sender As Object, e As EventArgs)
+        For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not Dialog.Modal OrElse Not Dialog.Visible Then Continue For
+            Dim Field = Dialog.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If Field IsNot Nothing Then
+                Messages.Add(Field.GetValue(Dialog))
+                Dialog.AcceptButton.PerformClick()
+                Continue For
+            End If
+            Dim Reply As String = Nothing
+            SyncLock Answers
+                If Answers.Count > 0 Then Reply = Answers.Dequeue
+            End SyncLock
+            If Reply Is Nothing Then
+                Dialog.Close()
+            Else
+                Dialog.Controls.Cast(Of Control).First(Function(C) TypeOf C Is TextBox OrElse (TypeOf C Is ComboBox AndAlso CType(C, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = Reply
+                Dialog.AcceptButton.PerformClick()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a control the way a user does, on the UI thread.
+    ''' </summary>
+    Public Sub Click(ByVal Target As Func(Of Control))
+        Run(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target(), {EventArgs.Empty}))
     End Sub
 
     Public Sub Unplug()
