@@ -356,6 +356,21 @@ Partial Public Class MainForm
                 EM_V2_Data = Data
             Case USB_DataType.USB_DTP_E_V3_INFO
                 EM_V3_Data = Data
+            Case USB_DataType.USB_DTP_PD_INFO
+                AP_PD_INFO.obj = StructureConverter.FromByte(Of PD_INFO_Byte)(Data)
+            Case USB_DataType.USB_DTP_ERR_INFO
+                AD_ERR_INFO = StructureConverter.FromByte(Of STR_AD_ERR_INFO)(Data)
+            Case USB_DataType.USB_DTP_AD_TEST_LOG
+                AD_Test_Log = StructureConverter.FromByte(Of STR_Adapter_Test_Log)(Data)
+            Case USB_DataType.USB_DTP_AD_INFO
+                ' The record comes last: after a test it is shown, after VenCheckForm's request it is
+                ' added there.
+                AD_INFO = StructureConverter.FromByte(Of Adapter_INFO)(Data)
+                If TestFlag = 0 Then
+                    ToUI(Sub() VenderForm.Set_AD_INFO(AD_INFO))
+                Else
+                    ToUI(AddressOf AdapterInfoToUI)
+                End If
         End Select
     End Sub
 
@@ -377,6 +392,18 @@ Partial Public Class MainForm
     Private Sub Set_CableEngineerCode(ByVal Code() As Byte)
         Cable_Code = Code
         TB_CableEngineerCode.Text = CodeText(Code)
+    End Sub
+
+    Private Sub BTN_VendorCheck_Click(sender As Object, e As EventArgs) Handles BTN_VendorCheck.Click
+        VenderForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the adapter identification window with the current record added.
+    ''' </summary>
+    Private Sub TB_AdapterEngineerCode_Click(sender As Object, e As EventArgs) Handles TB_AdapterEngineerCode.Click
+        VenderForm.Show()
+        If TB_AdapterEngineerCode.Text <> "" Then VenderForm.Set_AD_INFO(AD_INFO)
     End Sub
 
     Private Sub BTN_CopyCode_Click(sender As Object, e As EventArgs) Handles BTN_CopyCode.Click

@@ -98,6 +98,17 @@ Public Class VenCheckForm
 
         Return p
     End Function
+    ''' <summary>
+    ''' Writes the records, one GetValue row each, to a CSV file the user picks.
+    ''' </summary>
+    Private Sub BTN_ExportExcel_Click(sender As Object, e As EventArgs) Handles BTN_ExportExcel.Click
+        If AD_TestInfo.Count = 0 Then Return
+        Dim obj As SaveFileDialog = New SaveFileDialog() With {
+            .Filter = "csv檔 (*.csv)|*.csv"
+        }
+        If obj.ShowDialog() <> DialogResult.OK Then Return
+        IO.File.WriteAllLines(obj.FileName, AD_TestInfo.Select(Function(Info, Idx) GetValue(Idx + 1, Info)))
+    End Sub
     Private Sub Get_MinValue()
         Dim MaxRes = AD_TestInfo.Max(Function(AD_INFO) AD_INFO.Int_res)
         Dim SS = AD_TestInfo.FindIndex(Function(AD_INFO) AD_INFO.Int_res = MaxRes)

@@ -34,3 +34,37 @@ Public Module Samples
         If Data Is Nothing Then File.Delete(FullName) Else File.WriteAllBytes(FullName, Data)
     End Sub
 End Module
+
+Public Module AdapterSamples
+    Public Function Adapter(ByVal Vendor As Vendor_Typedefine.AD_Vendor, ByVal Score As Byte, Optional ByVal ChargeType As Byte = 6, Optional ByVal VDM_Time As UShort = 120) As Adapter_TypeDefine.Adapter_INFO
+        Dim Info = StructureConverter.StructureInit(Of Adapter_TypeDefine.Adapter_INFO)()
+        Info.VendorType = Vendor
+        Info.Score = Score
+        Info.ChargeType = ChargeType
+        Info.PortType = 8
+        Info.Apple_Verify = 1
+        Info.MaxWatt = 20
+        Info.OpenVolt = 5.05
+        Info.Version(0) = 3
+        Info.VDM_Time = VDM_Time
+        Info.PD_Capability = 2
+        Info.PD_SupVolt = New Byte() {50, 90, 120, 0, 0, 0}
+        Info.PD_SupCurt = New UShort() {300, 222, 150, 0, 0, 0}
+        Info.PD_OPV(0) = 5.02
+        Info.PD_OPV(1) = 9.05
+        Info.LD_VOL = New Single() {5, 4.9, 4.8, 4.7, 8.9, 8.8, 0, 0, 0, 0}
+        Info.LD_CUR = New Single() {1, 2, 2.9, 3, 2, 2.2, 0, 0, 0, 0}
+        Return Info
+    End Function
+
+    Public Sub AdapterTestFiles(ByVal Info As Adapter_TypeDefine.Adapter_INFO, Optional ByVal PD_Error_Flag As ULong = 0)
+        Dim Log = StructureConverter.StructureInit(Of Adapter_TypeDefine.STR_Adapter_Test_Log)()
+        Log.PD_Error_Flag = PD_Error_Flag
+        Dim PD = StructureConverter.StructureInit(Of Adapter_TypeDefine.PD_INFO_Byte)()
+        Text.Encoding.ASCII.GetBytes("Power Adapter").CopyTo(PD.ProductName, 0)
+        TesterFile("Adapter_INFO.bin", StructureConverter.GetBytes(Info))
+        TesterFile("AD_Test_Log.bin", StructureConverter.GetBytes(Log))
+        TesterFile("PD_INFO.bin", StructureConverter.GetBytes(PD))
+        TesterFile("AD_ERR_INFO.bin", StructureConverter.GetBytes(StructureConverter.StructureInit(Of Vendor_Typedefine.STR_AD_ERR_INFO)()))
+    End Sub
+End Module

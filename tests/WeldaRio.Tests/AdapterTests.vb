@@ -1,0 +1,93 @@
+Imports System.IO
+Imports WeldaRio
+Imports WeldaRio.Vendor_Typedefine
+
+Public Class AdapterTests
+    Private Sub AdapterTest(ByVal Info As Adapter_TypeDefine.Adapter_INFO, Optional ByVal PD_Error_Flag As ULong = 0)
+        AdapterTestFiles(Info, PD_Error_Flag)
+        WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
+        Run(Sub()
+                Main.TabControl1.SelectedTab = Main.Main_AdapterPage
+                Main.BTN_AdapterSendTest.PerformClick()
+            End Sub)
+        WaitFor(Function() Main.TB_AdapterEngineerCode.Text <> "")
+    End Sub
+
+    <Fact>
+    Public Sub AdapterTestShowsTheRecordAndItsCodeReachesTheIdentificationWindow()
+        AdapterTest(Adapter(AD_Vendor.AD_Vendor_APPLE_20W, 92))
+        Run(Sub()
+                Assert.Equal("原　装", Main.TB_AD_Result.Text)
+                Assert.Equal("20  W", Main.TB_Watt.Text)
+                Assert.Equal("DCP", Main.TB_PortType.Text)
+                Assert.Equal("苹   果   兼   容", Main.LB_AppleVerify.Text)
+                Assert.StartsWith("Power Adapter", Main.TB_ProductName.Text)
+                Assert.Equal("9.00 V 2.22 A", Main.FLP_PD_SupVolt.Controls(1).Text)
+                Assert.NotNull(Main.PB_Adapter_Score_1.Image)
+            End Sub)
+        ' The code as the page shows it, typed into 輸入工程代碼, and once with a typing error.
+        Dim Code = Run(Function() Main.TB_AdapterEngineerCode.Text)
+        Click(Function() Main.TB_AdapterEngineerCode)
+        Dim Count = Run(Function() CInt(Main.VenderForm.LB_TestCount.Text))
+        Answer(Code)
+        Run(Sub() Main.VenderForm.BTN_FactoryCode_Input.PerformClick())
+        Assert.Equal(Count + 1, Run(Function() CInt(Main.VenderForm.LB_TestCount.Text)))
+        Messages.Clear()
+        Answer("ZZ" & Code.Substring(2))
+        Run(Sub() Main.VenderForm.BTN_FactoryCode_Input.PerformClick())
+        Assert.Contains("FormatException", Messages.Single)
+        Assert.Equal(Count + 1, Run(Function() CInt(Main.VenderForm.LB_TestCount.Text)))
+
+        ' 要求測試結果 asks the tester for its record, which is added.
+        Run(Sub() Main.VenderForm.BTN_Get_EngineerCode.PerformClick())
+        WaitFor(Function() Main.VenderForm.LB_TestCount.Text = CStr(Count + 2))
+    End Sub
+
+    <Fact>
+    Public Sub PDErrorBit64ForcesScoreZero()
+        AdapterTest(Adapter(AD_Vendor.AD_Vendor_FAKE, 77), PD_Error_Flag:=64)
+        Run(Sub()
+                Assert.Equal("山　寨", Main.TB_AD_Result.Text)
+                Assert.Null(Main.PB_Adapter_Score_1.Image)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PagesFollowTheMaskAndWrap()
+        ' PD and PD_INFO only (mask 9): right from PD goes to PD_INFO and wraps back; left wraps too.
+        Run(Sub()
+                Main.AD_INFO_TO_UI(Adapter(AD_Vendor.AD_Vendor_OTH, 50, ChargeType:=2))
+                Dim Pages = Main.TabCtrl_Adapter_OpenVolt_Page
+                Assert.Equal({0, 9}, {Pages.SelectedIndex, Main.AD_PageMask})
+                Assert.Equal({Color.White, Color.FromArgb(64, 64, 64)}, {Main.LB_PD_Page.ForeColor, Main.LB_QC2_0_Page.ForeColor})
+                Main.BTN_Right.PerformClick()
+                Assert.Equal(3, Pages.SelectedIndex)
+                Main.BTN_Right.PerformClick()
+                Assert.Equal(0, Pages.SelectedIndex)
+                Main.BTN_Left.PerformClick()
+                Assert.Equal(3, Pages.SelectedIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VoltagesShowAsTheConnectedModelMeasuresThem()
+        Dim Info = Adapter(AD_Vendor.AD_Vendor_OTH, 50)
+        Info.PD_LOAD_FLAG = 10 << 6
+        Dim Shown = Function(Model As ConnectDevice)
+                        MainForm.SW_ConnectDeviece = Model
+                        Main.AD_INFO_TO_UI(Info)
+                        Return {Main.TB_OpenVolt.Text, Main.TB_LoadVolt.Text, Main.TB_LoadCurt.Text}
+                    End Function
+        Try
+            Run(Sub()
+                    Assert.Equal({"5.05 V", "", ""}, Shown(ConnectDevice.MF001))
+                    ' MF003: QC load slot 3, and the 9 V / 2.22 A PD load beside it.
+                    Assert.Equal({"5.05 | 9.05 V", "4.70 | 8.80 V", "3.00 | 2.20 A"}, Shown(ConnectDevice.MF003))
+                    ' V5: the 9 V load flag picks the 9 V PD entry and load slot 1.
+                    Assert.Equal({"5.05 | 9.05 V", "5.00 | 4.90 V", "1.00 | 2.00 A"}, Shown(ConnectDevice.MF003_V5_For_MF001))
+                End Sub)
+        Finally
+            MainForm.SW_ConnectDeviece = ConnectDevice.MF001
+        End Try
+    End Sub
+End Class
