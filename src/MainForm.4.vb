@@ -172,6 +172,8 @@ Partial Public Class MainForm
                      Case Factory_Type.Shenzhen
                          TB_ConnectState_ForceBurn.Text = State
                          TB_Version_ForceBurn.Text = "固件版本：" + gM_Ver.GetString
+                         ' The station burns every tester as soon as it is plugged in.
+                         FirmwareUpdate()
                      Case Factory_Type.ZendaVo
                          PCBA_Form.ConnectVersionUpdate(gM_Ver)
                      Case Else

@@ -136,6 +136,29 @@ Public Class Tester
         Next
     End Sub
 
+    Private Sub Expect(ByVal Start As IEnumerable(Of Byte), ByVal Size As Integer, ByVal FileName As String)
+        Incoming = New List(Of Byte)(Start)
+        IncomingSize = Size
+        IncomingFile = FileName
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the image or flash data up to the length it was told; the last chunk's padding is
+    ''' dropped. A whole firmware image is run at once: back to APROM, with its header's version.
+    ''' </summary>
+    Private Sub Take(ByVal Data() As Byte)
+        If IncomingFile Is Nothing Then Return
+        Incoming.AddRange(Data.Take(IncomingSize - Incoming.Count))
+        If Incoming.Count < IncomingSize Then Return
+        File.WriteAllBytes(Path.Combine(Folder, IncomingFile), Incoming.ToArray)
+        Log(IncomingFile & " written, " & IncomingSize & " bytes")
+        If IncomingFile = "APROM.bin" Then
+            Settings("Firmware") = String.Format("{0}.{1}.{2}.{3}", 2000 + Incoming(3), Incoming(2), Incoming(1), Incoming(0))
+            Reenumerate(1)
+        End If
+        IncomingFile = Nothing
+    End Sub
+
     ''' <summary>
     ''' Takes one report from the program.
     ''' </summary>
@@ -150,6 +173,24 @@ Public Class Tester
             Case &H66   ' SEND_READ_INFO
                 Send(&H67, Number("Serial"), Number("MfgDate"), Number("SalesDate"), Number("HwVersion"))
             Case &HE1   ' SEND_USB_DATA_ASK: the program has a packet
+            Case &H30   ' FIRMWARE_UP, with the image's 13-byte header
+                If Image = 1 Then
+                    Send(&H31, {1})     ' FW_GO_BOOT: off to the boot loader
+                    Reenumerate(2)
+                Else
+                    Dim Answer As Byte = If(Setting("FirmwareAnswer", "") = "VERSION", 2, If(Setting("FirmwareAnswer", "") = "FORMAT", 3, 1))
+                    Send(&H31, {Answer})
+                    If Answer = 1 Then Expect(Data.Take(13), BitConverter.ToInt32(Data, 8), "APROM.bin")
+                End If
+            Case &H32, &H42 ' FIRMWARE_DATA, SEND_Flash_Write_Data
+                Take(Data)
+            Case &H64   ' SEND_WRITE_SALES_DATE
+                Settings("SalesDate") = BitConverter.ToUInt32(Data, 0)
+                Log("sales date " & Settings("SalesDate"))
+                Send(&H65, {1})
+            Case &H40   ' SEND_Flash_Write: address, then length (0: nothing follows)
+                Send(&H41, {1})
+                If BitConverter.ToInt32(Data, 4) > 0 Then Expect(Data.Take(4), 4 + BitConverter.ToInt32(Data, 4), "Flash.bin")
             Case &H20   ' SEND_TEST: 1 cable, 2 adapter; each result goes out as it is in the folder
                 If Data(0) = 1 Then
                     SendResult(2, "E_V2.bin")

@@ -20,12 +20,12 @@ Public Class StartTests
                 Assert.Equal("NONE", Main.LB_SN.Text)
             End Sub)
         ' The tester names LDROM 2 and ConnectType names it 1: the name decides.
-        Plug("Model=MF001", "Image=LDROM", "Firmware=2024.5.7.3")
+        Plug("Model=MF001", "Image=LDROM", Firmware)
         WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_LDROM)
         WaitFor(Function() Main.TB_ConnectState.Text = "连线状态：Bootloader")
         Unplug()
         WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_NONE)
-        Plug("Model=MF001", "Image=APROM", "Firmware=2024.5.7.3", "Flash=2024.5.7.1", "Serial=100234", "MfgDate=20240102", "SalesDate=20240315", "HwVersion=3")
+        Plug(Defaults)
         WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
     End Sub
 End Class

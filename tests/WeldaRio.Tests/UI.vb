@@ -23,7 +23,7 @@ Public Module UI
         Started = True
         Directory.CreateDirectory(TesterDir)
         Environment.SetEnvironmentVariable("TESTER_DIR", TesterDir)
-        Plug("Model=MF001", "Image=APROM", "Firmware=2024.5.7.3", "Flash=2024.5.7.1", "Serial=100234", "MfgDate=20240102", "SalesDate=20240315", "HwVersion=3")
+        Plug(Defaults)
         Dim Ready As New ManualResetEvent(False)
         Dim Thread As New Thread(Sub()
                                      Dim Control As New Control
@@ -61,8 +61,8 @@ Public Module UI
     ''' <summary>
     ''' Waits up to ten seconds for Condition, checked on the UI thread.
     ''' </summary>
-    Public Sub WaitFor(ByVal Condition As Func(Of Boolean))
-        Dim Limit = Now.AddSeconds(10)
+    Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 10)
+        Dim Limit = Now.AddSeconds(Seconds)
         Do Until Run(Condition)
             If Now > Limit Then Throw New TimeoutException("condition not met; messages: " & String.Join(" | ", Messages))
             Thread.Sleep(50)
@@ -117,6 +117,22 @@ Public Module UI
     ''' </summary>
     Public Sub Click(ByVal Target As Func(Of Control))
         Run(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target(), {EventArgs.Empty}))
+    End Sub
+
+    Public Const Firmware As String = "Firmware=2024.5.7.3"
+    ''' <summary>
+    ''' An MF001 in APROM with the program's own firmware; tests that change it plug this back in.
+    ''' </summary>
+    Public ReadOnly Defaults() As String = {"Model=MF001", "Image=APROM", Firmware, "Flash=2024.5.7.1", "Serial=100234", "MfgDate=20240102", "SalesDate=20240315", "HwVersion=3"}
+
+    ''' <summary>
+    ''' Pulls the cable, then plugs the tester back in with these settings and waits for it.
+    ''' </summary>
+    Public Sub Replug(ParamArray Settings() As String)
+        Unplug()
+        WaitFor(Function() Main.PlugIN_Flag = WeldaRio.ConnectType.CST_NONE)
+        Plug(Settings)
+        WaitFor(Function() Main.PlugIN_Flag <> WeldaRio.ConnectType.CST_NONE)
     End Sub
 
     Public Sub Unplug()

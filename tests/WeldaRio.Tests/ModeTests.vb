@@ -1,0 +1,40 @@
+Imports System.IO
+Imports WeldaRio
+
+''' <summary>
+''' Runs the program in a factory mode as its own process, set up the way a station sets it up (its
+''' .config file), with a stand-in tester of its own.
+''' </summary>
+Public Class ModeTests
+    Private Function StartProgram(ByVal Mode As String, ByVal PCBA As Boolean, ParamArray Settings() As String) As Process
+        Dim Dir = Directory.CreateDirectory(Path.Combine(TesterDir, Mode)).FullName
+        Dim Tester = Directory.CreateDirectory(Path.Combine(Dir, "tester")).FullName
+        Dim Here = Path.GetDirectoryName(GetType(MainForm).Assembly.Location)
+        For Each Name In Directory.GetFiles(Here, "*.dll").Concat({Path.Combine(Here, "WeldaRio.exe")})
+            File.Copy(Name, Path.Combine(Dir, Path.GetFileName(Name)), True)
+        Next
+        File.WriteAllText(Path.Combine(Dir, "WeldaRio.exe.config"), File.ReadAllText(Path.Combine(Here, "WeldaRio.exe.config")).Replace("<value>NONE</value>", "<value>" & Mode & "</value>").Replace("<value>False</value>", "<value>" & PCBA & "</value>"))
+        File.WriteAllLines(Path.Combine(Tester, "tester.ini"), Settings)
+        Dim Info As New ProcessStartInfo("mono", """" & Path.Combine(Dir, "WeldaRio.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Dir}
+        Info.EnvironmentVariables("TESTER_DIR") = Tester
+        Return Process.Start(Info)
+    End Function
+
+    <Fact>
+    Public Sub TheShenzhenStationBurnsEachTesterOnConnectWithTodayAsItsSalesDate()
+        Dim Program = StartProgram("Shenzhen", False, "Model=MF001", Firmware, "Flash=2024.5.7.1")
+        Try
+            Dim Tester = Path.Combine(TesterDir, "Shenzhen", "tester")
+            Dim Limit = Now.AddSeconds(40)
+            Do Until File.Exists(Path.Combine(Tester, "tester.log")) AndAlso File.ReadAllText(Path.Combine(Tester, "tester.log")).Contains("sales date")
+                Assert.True(Now < Limit, "no update")
+                Threading.Thread.Sleep(200)
+            Loop
+            ' The same version is burnt all the same, and today goes in as the sales date.
+            Assert.Equal(WeldaRio.My.Resources.APROM_s1, File.ReadAllBytes(Path.Combine(Tester, "APROM.bin")))
+            Assert.Contains("sales date " & Now.ToString("yyyyMMdd"), File.ReadAllText(Path.Combine(Tester, "tester.log")))
+        Finally
+            Program.Kill()
+        End Try
+    End Sub
+End Class
