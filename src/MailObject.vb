@@ -8,7 +8,7 @@ Imports System.Text
 Public Class MailObject
     Const account As String = "reports@mail.example"
     Const password As String = "<SMTP_PASSWORD>"
-    Const smtp As String = "smtp.163.com"
+    ReadOnly smtp As String = My.Settings.SmtpHost
 
     Dim C_INFO As CABLE_INFO_OBJ
     Dim Mail_AttrPath As String

@@ -396,6 +396,49 @@ Partial Public Class MainForm
         TB_CableEngineerCode.Text = CodeText(Code)
     End Sub
 
+    ''' <summary>
+    ''' Writes one file of a fail report to the temporary folder.
+    ''' </summary>
+    Private Function ReportFile(ByVal Name As String, ByVal Data() As Byte) As String
+        Dim FullName As String = IO.Path.Combine(IO.Path.GetTempPath(), Name)
+        Util.WriteFile(FullName, Data)
+        Return FullName
+    End Function
+
+    ''' <summary>
+    ''' Mails the last cable result as the files that read it back: C_DATA.bin with the E-marker
+    ''' dumps for EmarkerForm, C_DATA.txt for EnginerringForm's 源碼.
+    ''' </summary>
+    Private Sub BTN_FailReport_Click(sender As Object, e As EventArgs) Handles BTN_FailReport.Click
+        If TB_CableEngineerCode.Text = "" AndAlso TB_Description.Text <> "Emarker读取" Then Return
+        Dim Message As String = InputBox("请描述问题", "错误回报")
+        If Message = "" Then Return
+        Dim Data() As Byte = StructureConverter.GetBytes(C_INFO.obj)
+        Dim Files As New List(Of String) From {ReportFile("C_DATA.bin", Data)}
+        If EM_V2_Data IsNot Nothing Then Files.Add(ReportFile("V2_Data.bin", EM_V2_Data))
+        If EM_V3_Data IsNot Nothing Then Files.Add(ReportFile("V3_Data.bin", EM_V3_Data))
+        Files.Add(ReportFile("C_DATA.txt", System.Text.Encoding.ASCII.GetBytes(CodeText(Data))))
+        Dim Mail As New MailObject
+        Mail.Send(Message, Files, C_INFO, gM_Ver, gS_Ver, gHD_Ver)
+        Files.ForEach(AddressOf IO.File.Delete)
+    End Sub
+
+    ''' <summary>
+    ''' Mails the last adapter record as VenCheckForm's 輸入工程代碼_Bin reads it, and its test log
+    ''' as 輸入AD_Test_Log_Bin reads it.
+    ''' </summary>
+    Private Sub BTN_AdapterFailReport_Click(sender As Object, e As EventArgs) Handles BTN_AdapterFailReport.Click
+        If TB_AdapterEngineerCode.Text = "" Then Return
+        Dim Message As String = InputBox("请描述问题", "错误回报")
+        If Message = "" Then Return
+        Dim Files() As String = {
+            ReportFile("AD_INFO.bin", EngineeringCode_Define.EngineeringEncrypt(StructureConverter.GetBytes(AD_INFO))),
+            ReportFile("AD_Test_Log.bin", Decrypt.EncryptData(StructureConverter.GetBytes(AD_Test_Log)))}
+        Dim Mail As New MailObject
+        Mail.SendAdapterINFO(Message, AD_INFO.MaxWatt, Files, gM_Ver, gS_Ver, gHD_Ver)
+        Array.ForEach(Files, AddressOf IO.File.Delete)
+    End Sub
+
     Private Sub BTN_VendorCheck_Click(sender As Object, e As EventArgs) Handles BTN_VendorCheck.Click
         VenderForm.Show()
     End Sub

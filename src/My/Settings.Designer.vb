@@ -54,6 +54,14 @@ Namespace My
                 Return CType(Me("PCBA_Version"),Boolean)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.163.com")>  _
+        Public ReadOnly Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -3,16 +3,6 @@ Imports WeldaRio
 Imports WeldaRio.Vendor_Typedefine
 
 Public Class AdapterTests
-    Private Sub AdapterTest(ByVal Info As Adapter_TypeDefine.Adapter_INFO, Optional ByVal PD_Error_Flag As ULong = 0)
-        AdapterTestFiles(Info, PD_Error_Flag)
-        WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
-        Run(Sub()
-                Main.TabControl1.SelectedTab = Main.Main_AdapterPage
-                Main.BTN_AdapterSendTest.PerformClick()
-            End Sub)
-        WaitFor(Function() Main.TB_AdapterEngineerCode.Text <> "")
-    End Sub
-
     <Fact>
     Public Sub AdapterTestShowsTheRecordAndItsCodeReachesTheIdentificationWindow()
         AdapterTest(Adapter(AD_Vendor.AD_Vendor_APPLE_20W, 92))

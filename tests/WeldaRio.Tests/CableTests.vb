@@ -2,17 +2,6 @@ Imports System.IO
 Imports WeldaRio
 
 Public Class CableTests
-    Private Sub CableTest(ByVal Info() As Byte, Optional ByVal V2() As Byte = Nothing, Optional ByVal V3() As Byte = Nothing)
-        TesterFile("CABLE_INFO.bin", Info)
-        TesterFile("E_V2.bin", V2)
-        TesterFile("E_V3.bin", V3)
-        WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
-        Run(Sub()
-                Main.TabControl1.SelectedTab = Main.TabPage3
-                Main.BTN_SendTest.PerformClick()
-            End Sub)
-    End Sub
-
     <Fact>
     Public Sub CableTestShowsTheResultAndItsCodeOpensInTheEngineeringWindow()
         CableTest(Cable(87, CABLE_RESULT.CABLE_ORG))
@@ -38,6 +27,13 @@ Public Class CableTests
         Answer(Code)
         Run(Sub() Main.EngForm.BTN_Decrept.PerformClick())
         Run(Sub() Assert.Equal("原装", Main.EngForm.TB_RESULT.Text))
+        ' 源碼 reads a raw dump; each decode appends a line to TrimLog.txt.
+        Answer(String.Join(" ", Cable(30, CABLE_RESULT.CABLE_High_Imitation).Select(Function(B) B.ToString("X2"))))
+        Run(Sub() Main.EngForm.Btn_Org.PerformClick())
+        Run(Sub() Assert.Equal("高仿", Main.EngForm.TB_RESULT.Text))
+        Assert.StartsWith("30,", File.ReadAllLines("TrimLog.txt").Last)
+        Answer(Code)
+        Run(Sub() Main.EngForm.BTN_Decrept.PerformClick())
         File.Delete(Path.Combine(TesterDir, "RCV_TEST_INFO.bin"))
         Run(Sub() Main.EngForm.BTN_DataCheck.PerformClick())
         WaitFor(Function() Main.TB_RESULT.Text = "原装")

@@ -26,6 +26,20 @@ Public Module Samples
     End Function
 
     ''' <summary>
+    ''' Runs a cable test (铁头识别, 读码识别) on these results.
+    ''' </summary>
+    Public Sub CableTest(ByVal Info() As Byte, Optional ByVal V2() As Byte = Nothing, Optional ByVal V3() As Byte = Nothing)
+        TesterFile("CABLE_INFO.bin", Info)
+        TesterFile("E_V2.bin", V2)
+        TesterFile("E_V3.bin", V3)
+        WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
+        Run(Sub()
+                Main.TabControl1.SelectedTab = Main.TabPage3
+                Main.BTN_SendTest.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Puts a result file in the stand-in tester's folder; Nothing removes it.
     ''' </summary>
     Public Sub TesterFile(ByVal Name As String, ByVal Data() As Byte)
@@ -56,6 +70,19 @@ Public Module AdapterSamples
         Info.LD_CUR = New Single() {1, 2, 2.9, 3, 2, 2.2, 0, 0, 0, 0}
         Return Info
     End Function
+
+    ''' <summary>
+    ''' Runs an adapter test (充电头识别) on this record and waits for its code.
+    ''' </summary>
+    Public Sub AdapterTest(ByVal Info As Adapter_TypeDefine.Adapter_INFO, Optional ByVal PD_Error_Flag As ULong = 0)
+        AdapterTestFiles(Info, PD_Error_Flag)
+        WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
+        Run(Sub()
+                Main.TabControl1.SelectedTab = Main.Main_AdapterPage
+                Main.BTN_AdapterSendTest.PerformClick()
+            End Sub)
+        WaitFor(Function() Main.TB_AdapterEngineerCode.Text <> "")
+    End Sub
 
     Public Sub AdapterTestFiles(ByVal Info As Adapter_TypeDefine.Adapter_INFO, Optional ByVal PD_Error_Flag As ULong = 0)
         Dim Log = StructureConverter.StructureInit(Of Adapter_TypeDefine.STR_Adapter_Test_Log)()
