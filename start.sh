@@ -12,6 +12,8 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
 fi
 export MONO_IOMAP=all
+# Links open in the explorer stand-in, which logs them to $EXPLORER_LOG.
+export PATH="$here/stubs/explorer:$PATH"
 # Fail reports go to the SMTP stand-in on this machine, which saves them under $MAIL_DIR.
 sed -i 's#<value>smtp.163.com</value>#<value>localhost</value>#' "$here/src/bin/Debug/net48/WeldaRio.exe.config"
 pgrep -f SmtpServer.exe >/dev/null || bash "$here/stubs/SmtpServer/start"

@@ -50,7 +50,11 @@ Public Class EngineeringCode_Define
 
         Dim RND As New Random
         Out(0) = RND.Next(0, 5) + &HA
-        Out(1) = RND.Next(0, 255)
+        ' A byte equal to the key would encode as 0 and so decode as 0: draw until no byte is (a key
+        ' of 0 leaves every byte as it is).
+        Do
+            Out(1) = RND.Next(0, 255)
+        Loop While Out(1) <> 0 AndAlso Array.IndexOf(Data, CByte(FactoryHash(Out(0) - &HA) Xor Out(1))) >= 0
         Out(2) = BitConverter.GetBytes(DataLen)(0)
         Out(3) = BitConverter.GetBytes(DataLen)(1)
 

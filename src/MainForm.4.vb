@@ -97,6 +97,7 @@ Partial Public Class MainForm
         VenderForm = New VenCheckForm
         EngForm = New EnginerringForm
         Console_Page = PrintConsole
+        If Factory_Mode = Factory_Type.ZendaVo Then VisibleConsole(True)
         PlugIN_Flag = ConnectType.CST_NONE
         gM_Ver = New Firmware_Version
         gM_Flash_Ver = New Firmware_Version
@@ -156,6 +157,8 @@ Partial Public Class MainForm
         g_USB.ReadEventAdd(CMD.SEND_Flash_Write_ASK, Sub(RBuf) g_UpdateWaitRSP = False)
         g_USB.ReadEventAdd(CMD.SEND_WRITE_SALES_DATE_ASK, Sub(RBuf) g_UpdateSaleDateRSP = True)
         g_USB.ReadEventAdd(CMD.SEND_USB_DATA_RES, AddressOf RCV_USB_Data)
+        g_USB.ReadEventAdd(CMD.SEND_LOG_PRINT, AddressOf RCV_LogPrint)
+        g_USB.ReadEventAdd(CMD.RCV_PD_INFO, AddressOf RCV_PD_Message)
     End Sub
 
     ''' <summary>
@@ -183,6 +186,8 @@ Partial Public Class MainForm
              End Sub)
         If PlugIN_Flag = ConnectType.CST_APROM Then
             g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_READ_INFO, Nothing))
+            ' A tester that was plugged in again has forgotten that its prints are wanted.
+            If USB_PRINTF_EN Then g_USB.SetWriteEvent(AddressOf BW_SEND_LOG_PRINT)
         End If
     End Sub
 
@@ -374,6 +379,77 @@ Partial Public Class MainForm
                     ToUI(AddressOf AdapterInfoToUI)
                 End If
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' A line the tester prints, with the seconds since the start, while the console is on.
+    ''' </summary>
+    Private Sub RCV_LogPrint(ByVal RBuf() As Byte)
+        Dim Line As String = String.Format("[{0:0.000}] {1}", (Now.Ticks - T_MSEC) / 10000000.0, System.Text.Encoding.UTF8.GetString(RBuf, 3, RBuf(2) - 2))
+        ToUI(Sub()
+                 If USB_PRINTF_EN Then TB_Console.AppendText(Line & vbCrLf)
+             End Sub)
+    End Sub
+
+    Private Sub BTN_Console_Clear_Click(sender As Object, e As EventArgs) Handles BTN_Console_Clear.Click
+        TB_Console.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' A PD message the tester saw goes to PD_Listener, which opens with the first one.
+    ''' </summary>
+    Private Sub RCV_PD_Message(ByVal RBuf() As Byte)
+        ToUI(Sub()
+                 If Not PD_Listener.Visible Then PD_Listener.Show()
+                 PD_Listener.PD_Add_Message(RBuf)
+             End Sub)
+    End Sub
+
+    Private Sub BTN_ForceLCD_Click(sender As Object, e As EventArgs) Handles BTN_ForceLCD.Click
+        LCD_MenuStrip.Show(BTN_ForceLCD, New Point(0, BTN_ForceLCD.Height))
+    End Sub
+
+    ''' <summary>
+    ''' Tells the tester which screen it has: the item's place in the menu.
+    ''' </summary>
+    Private Sub LCD_Item_Click(sender As Object, e As EventArgs) Handles HX8352.Click, S6D04D1.Click, S6D04D2.Click
+        Dim Number As Byte = LCD_MenuStrip.Items.IndexOf(sender)
+        g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_FORCE_LCD_NUM, New Byte() {Number}))
+    End Sub
+
+    Private Sub BootKEY_A_Click(sender As Object, e As EventArgs) Handles BootKEY_A.Click
+        g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.BOOTLOADER_UP, Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' Loads the update page, lets ProgressChanged read the file names on it, and reports the
+    ''' newest one; "获取失败" when the page does not come within its time.
+    ''' </summary>
+    Private Sub Background_GetSoftware_DoWork(sender As Object, e As DoWorkEventArgs) Handles Background_GetSoftware.DoWork
+        FindSowareVerResult = False
+        Try
+            ST_Update = UpdateState.ST_Update_TryWebResponse
+            Invoke(Sub() WebBrowser1.Navigate(UpdateURL))
+            Dim Limit As Date = Now.AddSeconds(10)
+            Do Until Now > Limit OrElse Invoke(Function() WebBrowser1.ReadyState = WebBrowserReadyState.Complete)
+                Threading.Thread.Sleep(100)
+            Loop
+            ST_Update = UpdateState.ST_Update_GetNewSoftwareName
+            Background_GetSoftware.ReportProgress(BackgroundUpdateProgress.ST_Back_GetHtml)
+            Limit = Now.AddSeconds(2)
+            Do Until Now > Limit OrElse ST_Update = UpdateState.ST_Update_CheckVersion
+                Threading.Thread.Sleep(100)
+            Loop
+            If ST_Update = UpdateState.ST_Update_CheckVersion Then
+                Dim Names() As String = NewSoftWareFileName.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+                FindSowareVerResult = Names.Length > 0
+                If FindSowareVerResult Then WebSoftWareVer = Names.Max
+            End If
+        Catch ex As Exception
+            Debug.Print(ex.ToString)
+        End Try
+        ST_Update = UpdateState.ST_Update_Done
+        Background_GetSoftware.ReportProgress(BackgroundUpdateProgress.ST_UpdateForm)
     End Sub
 
     Private Sub BW_SEND_LOG_PRINT()

@@ -206,11 +206,31 @@ Public Class PD_Listener
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-
+        ListView1.Items.Clear()
+        ListView2.Items.Clear()
+        TextBox1.Text = Nothing
+        g_PD_Data_list.Clear()
+        g_PD_MSG_IDX = 0
     End Sub
 
+    ''' <summary>
+    ''' Saves the rows as text, one line each, the columns split by tabs.
+    ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim obj As New SaveFileDialog() With {.Filter = "txt|*.txt"}
+        If obj.ShowDialog() <> DialogResult.OK Then Return
+        IO.File.WriteAllLines(obj.FileName, ListView1.Items.Cast(Of ListViewItem).Select(Function(Row) String.Join(vbTab, Row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(Item) Item.Text))))
+    End Sub
 
+    ''' <summary>
+    ''' Shows the selected message's objects and bytes; a hard reset has none.
+    ''' </summary>
+    Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView1.SelectedIndexChanged
+        If ListView1.SelectedIndices.Count = 0 Then Return
+        Dim Info() As Byte = g_PD_Data_list(ListView1.SelectedIndices(0))
+        If Info.Length = 1 Then Return
+        ListView2_Show(Info)
+        TextView_Show(Info)
     End Sub
 
     Private Sub PD_Listener_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

@@ -21,6 +21,8 @@ Public Class Tester
     Private IncomingFile As String
     Private ReadOnly Uploads As New Dictionary(Of Byte, List(Of Byte))
     Private LastUpload As Date
+    Private PrintsOn As Boolean
+    Private LastLook As Date
 
     ''' <summary>
     ''' VID/PID of each model, as the program looks for them.
@@ -160,6 +162,29 @@ Public Class Tester
     End Sub
 
     ''' <summary>
+    ''' Reports it has to tell, each from a file in its folder, sent once (the file is then renamed
+    ''' .sent): log_print.txt, a line of text a report, while its prints are on; pd_messages.txt,
+    ''' pcba_rsl.txt and pcba_prompt.txt, a report's payload in hex a line.
+    ''' </summary>
+    Private Sub SendFiles()
+        LastLook = Now
+        If Image <> 1 Then Return
+        For Each Item In {Tuple.Create("log_print.txt", CByte(&HEA)), Tuple.Create("pd_messages.txt", CByte(&HFC)), Tuple.Create("pcba_rsl.txt", CByte(&HEB)), Tuple.Create("pcba_prompt.txt", CByte(&HEC))}
+            Dim FullName As String = Path.Combine(Folder, Item.Item1)
+            If Not File.Exists(FullName) OrElse (Item.Item2 = &HEA AndAlso Not PrintsOn) Then Continue For
+            For Each Line In File.ReadAllLines(FullName).Where(Function(L) L.Trim <> "")
+                If Item.Item2 = &HEA Then
+                    Send(Item.Item2, Text.Encoding.UTF8.GetBytes(Line))
+                Else
+                    Send(Item.Item2, Line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(Hex) Convert.ToByte(Hex, 16)).ToArray)
+                End If
+            Next
+            File.Delete(FullName & ".sent")
+            File.Move(FullName, FullName & ".sent")
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Takes one report from the program.
     ''' </summary>
     Public Sub Receive(ByVal Report() As Byte)
@@ -173,6 +198,9 @@ Public Class Tester
             Case &H66   ' SEND_READ_INFO
                 Send(&H67, Number("Serial"), Number("MfgDate"), Number("SalesDate"), Number("HwVersion"))
             Case &HE1   ' SEND_USB_DATA_ASK: the program has a packet
+            Case &HEA   ' SEND_LOG_PRINT: 1 on, 0 off
+                PrintsOn = Data(0) = 1
+                Log(String.Format("cmd={0:X2} data={1}", Command, BitConverter.ToString(Data)))
             Case &H30   ' FIRMWARE_UP, with the image's 13-byte header
                 If Image = 1 Then
                     Send(&H31, {1})     ' FW_GO_BOOT: off to the boot loader
@@ -244,6 +272,7 @@ Public Class Tester
             Dim Report() As Byte = Nothing
             If Reports.TryDequeue(Report) Then Return Report
             If Uploads.Count > 0 AndAlso Now > LastUpload.AddMilliseconds(150) Then UploadDone()
+            If Now > LastLook.AddMilliseconds(500) Then SendFiles()
             If NextImage <> 0 Then
                 Image = NextImage
                 NextImage = 0

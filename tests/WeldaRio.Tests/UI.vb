@@ -131,6 +131,8 @@ Public Module UI
     Public Sub Replug(ParamArray Settings() As String)
         Unplug()
         WaitFor(Function() Main.PlugIN_Flag = WeldaRio.ConnectType.CST_NONE)
+        ' Long enough for the program's next look for the tester (every 200 ms) to see it gone.
+        Thread.Sleep(500)
         Plug(Settings)
         WaitFor(Function() Main.PlugIN_Flag <> WeldaRio.ConnectType.CST_NONE)
     End Sub
