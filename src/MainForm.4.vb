@@ -159,6 +159,8 @@ Partial Public Class MainForm
         g_USB.ReadEventAdd(CMD.SEND_USB_DATA_RES, AddressOf RCV_USB_Data)
         g_USB.ReadEventAdd(CMD.SEND_LOG_PRINT, AddressOf RCV_LogPrint)
         g_USB.ReadEventAdd(CMD.RCV_PD_INFO, AddressOf RCV_PD_Message)
+        g_USB.ReadEventAdd(CMD.SEND_PCBA_TEST_RSL, Sub(RBuf) ToUI(Sub() PCBA_Form.BR_PCBA_TEST_RSL(RBuf)))
+        g_USB.ReadEventAdd(CMD.SEND_PCBA_TEST_PROMPT, Sub(RBuf) ToUI(Sub() PCBA_Form.BR_PCBA_TEST_PROMPT(RBuf)))
     End Sub
 
     ''' <summary>
@@ -179,6 +181,8 @@ Partial Public Class MainForm
                          FirmwareUpdate()
                      Case Factory_Type.ZendaVo
                          PCBA_Form.ConnectVersionUpdate(gM_Ver)
+                         ' The PCBA station burns its own image into each board it is given.
+                         FirmwareUpdate()
                      Case Else
                          TB_ConnectState.Text = State
                          TB_Version.Text = "固件版本：" + gM_Ver.GetString
@@ -188,6 +192,7 @@ Partial Public Class MainForm
             g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_READ_INFO, Nothing))
             ' A tester that was plugged in again has forgotten that its prints are wanted.
             If USB_PRINTF_EN Then g_USB.SetWriteEvent(AddressOf BW_SEND_LOG_PRINT)
+            If Factory_Mode = Factory_Type.ZendaVo Then FactoryEvent()
         End If
     End Sub
 

@@ -244,12 +244,13 @@ Public Class Tester
     End Sub
 
     ''' <summary>
-    ''' Writes each upload to the folder and sends it back as a result. A real tester judges the
-    ''' uploaded record again; the stand-in cannot, and answers with the record as it came.
+    ''' Once no slice has come for a while, writes each upload to the folder and sends it back as a
+    ''' result. A real tester judges the uploaded record again; the stand-in cannot, and answers
+    ''' with the record as it came.
     ''' </summary>
     Private Sub UploadDone()
         SyncLock Uploads
-            UploadsDone()
+            If Uploads.Count > 0 AndAlso Now > LastUpload.AddMilliseconds(150) Then UploadsDone()
         End SyncLock
     End Sub
 
@@ -271,7 +272,7 @@ Public Class Tester
         Do While IsPlugged()
             Dim Report() As Byte = Nothing
             If Reports.TryDequeue(Report) Then Return Report
-            If Uploads.Count > 0 AndAlso Now > LastUpload.AddMilliseconds(150) Then UploadDone()
+            UploadDone()
             If Now > LastLook.AddMilliseconds(500) Then SendFiles()
             If NextImage <> 0 Then
                 Image = NextImage

@@ -83,23 +83,6 @@ Public Class CableTests
 End Class
 
 Public Class CableRuleTests
-    ''' <summary>
-    ''' One SEND_USB_DATA_RES report: data type, index, packet count, bytes used, then the bytes.
-    ''' </summary>
-    Private Function Packet(ByVal Data() As Byte, ByVal Index As Integer) As Byte()
-        Dim Count = (Data.Length + 57) \ 58
-        Dim Part = Data.Skip(Index * 58).Take(58).ToArray
-        Dim Report(64) As Byte
-        Report(1) = CMD.SEND_USB_DATA_RES
-        Report(2) = Part.Length + 6
-        Report(3) = USB_DataType.USB_DTP_C_INFO
-        Report(4) = Index
-        Report(5) = Count
-        Report(6) = Part.Length
-        Part.CopyTo(Report, 7)
-        Return Report
-    End Function
-
     <Fact>
     Public Sub PacketsAreGatheredByIndexAndAMissingOneHoldsTheResult()
         WaitFor(Function() Main.PlugIN_Flag = ConnectType.CST_APROM)
@@ -107,16 +90,16 @@ Public Class CableRuleTests
         Dim Count = (Data.Length + 57) \ 58
         Run(Sub() Main.Clear_CableResult())
         For Index = 0 To Count - 2
-            MainForm.g_USB.Do_ReadEvent(Packet(Data, Index))
+            MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_C_INFO, Data, Index))
         Next
         Threading.Thread.Sleep(300)
         Run(Sub() Assert.Equal("", Main.TB_RESULT.Text))
         ' The last one comes, then the others again out of order.
-        MainForm.g_USB.Do_ReadEvent(Packet(Data, Count - 1))
+        MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_C_INFO, Data, Count - 1))
         WaitFor(Function() Main.TB_RESULT.Text = "台系")
         Run(Sub() Main.Clear_CableResult())
         For Index = Count - 1 To 0 Step -1
-            MainForm.g_USB.Do_ReadEvent(Packet(Data, Index))
+            MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_C_INFO, Data, Index))
         Next
         WaitFor(Function() Main.TB_RESULT.Text = "台系")
     End Sub

@@ -40,6 +40,23 @@ Public Module Samples
     End Sub
 
     ''' <summary>
+    ''' One SEND_USB_DATA_RES report as the tester sends it: data type, index, packet count, bytes used, then the bytes.
+    ''' </summary>
+    Public Function Packet(ByVal DataType As USB_DataType, ByVal Data() As Byte, ByVal Index As Integer) As Byte()
+        Dim Count = (Data.Length + 57) \ 58
+        Dim Part = Data.Skip(Index * 58).Take(58).ToArray
+        Dim Report(64) As Byte
+        Report(1) = CMD.SEND_USB_DATA_RES
+        Report(2) = Part.Length + 6
+        Report(3) = DataType
+        Report(4) = Index
+        Report(5) = Count
+        Report(6) = Part.Length
+        Part.CopyTo(Report, 7)
+        Return Report
+    End Function
+
+    ''' <summary>
     ''' Puts a result file in the stand-in tester's folder; Nothing removes it.
     ''' </summary>
     Public Sub TesterFile(ByVal Name As String, ByVal Data() As Byte)
