@@ -37,4 +37,24 @@ Public Class ModeTests
             Program.Kill()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ThePCBAStationWritesTheMfgDateAndBurnsThePCBAImageWithoutFlash()
+        Dim Program = StartProgram("ZendaVo", True, "Model=MF001", "Firmware=2024.1.2.1", "Flash=2023.1.1.1")
+        Try
+            Dim Tester = Path.Combine(TesterDir, "ZendaVo", "tester")
+            Dim Limit = Now.AddSeconds(40)
+            Do Until File.Exists(Path.Combine(Tester, "tester.log")) AndAlso File.ReadAllText(Path.Combine(Tester, "tester.log")).Contains("APROM.bin written")
+                Assert.True(Now < Limit, "no update")
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Equal(WeldaRio.My.Resources.PCBA_APROM_s, File.ReadAllBytes(Path.Combine(Tester, "APROM.bin")))
+            Assert.Contains("cmd=62 data=" & BitConverter.ToString(BitConverter.GetBytes(CUInt(Now.ToString("yyyyMMdd")))), File.ReadAllText(Path.Combine(Tester, "tester.log")))
+            ' PCBAFastBurn: the flash is not written, whatever its version.
+            Threading.Thread.Sleep(4000)
+            Assert.False(File.Exists(Path.Combine(Tester, "Flash.bin")))
+        Finally
+            Program.Kill()
+        End Try
+    End Sub
 End Class
