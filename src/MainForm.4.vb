@@ -108,7 +108,6 @@ Partial Public Class MainForm
         UI_SW_Version_Update(My.Application.Info.Version.ToString, "2024/05/07")
         Try
             WebBrowser1 = New WebBrowser
-            WebBrowser1.ScriptErrorsSuppressed = True
             BrowserSetting(WebBrowser1, True)
         Catch ex As Exception
             Debug.Print(ex.ToString)
@@ -182,7 +181,7 @@ Partial Public Class MainForm
                      Case Factory_Type.ZendaVo
                          PCBA_Form.ConnectVersionUpdate(gM_Ver)
                          ' The PCBA station burns its own image into each board it is given.
-                         FirmwareUpdate()
+                         If PCBA_Version Then FirmwareUpdate()
                      Case Else
                          TB_ConnectState.Text = State
                          TB_Version.Text = "固件版本：" + gM_Ver.GetString

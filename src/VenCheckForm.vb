@@ -341,7 +341,7 @@ Public Class VenCheckForm
                 If LB.Name.Contains("LB_220V") Then LB.Text = ""
             End If
         Next
-        ' If several entries match the vendor at 110V, the last one in Data is shown.
+        ' If several entries match the vendor at one voltage, the last one in Data is shown.
         For Each ErrorInfo As STR_Adapter_Error In MainForm.AD_ERR_INFO.Data
             If Tmp_SelectVendor = ErrorInfo.VendorType Then
                 If ErrorInfo.Sup_Volt = AD_Support_Volt_TYPE.AD_110V Then
@@ -350,6 +350,12 @@ Public Class VenCheckForm
                     LB_110V_MinValue.Text = String.Format("{0:0.0000}", ErrorInfo.Min_Value)
                     LB_110V_MaxValue.Text = String.Format("{0:0.0000}", ErrorInfo.Max_Value)
                     LB_110V_TestValue.Text = String.Format("{0:0.0000}", ErrorInfo.Test_Value)
+                ElseIf ErrorInfo.Sup_Volt = AD_Support_Volt_TYPE.AD_220V Then
+                    LB_220V_Vendor.Text = ErrorInfo.VendorType.GetEnumDescription
+                    LB_220V_ErrOption.Text = ErrorInfo.Error_Mask.GetEnumDescription
+                    LB_220V_MinValue.Text = String.Format("{0:0.0000}", ErrorInfo.Min_Value)
+                    LB_220V_MaxValue.Text = String.Format("{0:0.0000}", ErrorInfo.Max_Value)
+                    LB_220V_TestValue.Text = String.Format("{0:0.0000}", ErrorInfo.Test_Value)
                 End If
             End If
         Next

@@ -172,6 +172,8 @@ Public Class Tester
         For Each Item In {Tuple.Create("log_print.txt", CByte(&HEA)), Tuple.Create("pd_messages.txt", CByte(&HFC)), Tuple.Create("pcba_rsl.txt", CByte(&HEB)), Tuple.Create("pcba_prompt.txt", CByte(&HEC))}
             Dim FullName As String = Path.Combine(Folder, Item.Item1)
             If Not File.Exists(FullName) OrElse (Item.Item2 = &HEA AndAlso Not PrintsOn) Then Continue For
+            ' The fixture's adapter steps read the adapter record, which comes first.
+            If Item.Item2 = &HEB Then SendResult(4, "Adapter_INFO.bin")
             For Each Line In File.ReadAllLines(FullName).Where(Function(L) L.Trim <> "")
                 If Item.Item2 = &HEA Then
                     Send(Item.Item2, Text.Encoding.UTF8.GetBytes(Line))

@@ -80,4 +80,19 @@ Public Class AdapterTests
             MainForm.SW_ConnectDeviece = ConnectDevice.MF001
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ErrorDataShowsEachVoltageOfTheChosenAdapter()
+        Dim Errors = StructureConverter.StructureInit(Of STR_AD_ERR_INFO)()
+        Errors.Data(0) = New STR_Adapter_Error With {.VendorType = AD_Vendor.AD_Vendor_MDV_18W, .Sup_Volt = AD_Support_Volt_TYPE.AD_110V, .Error_Mask = Adapter_Error_Mask_List.ER_OCP_Mask, .Test_Value = 1.5}
+        Errors.Data(1) = New STR_Adapter_Error With {.VendorType = AD_Vendor.AD_Vendor_MDV_18W, .Sup_Volt = AD_Support_Volt_TYPE.AD_220V, .Error_Mask = Adapter_Error_Mask_List.ER_Rasing_Mask, .Test_Value = 2.5}
+        Run(Sub()
+                Main.AD_ERR_INFO = Errors
+                Main.VenderForm.Show()
+                Main.VenderForm.CB_ER_Adapter.SelectedIndex = AD_Vendor.AD_Vendor_MDV_18W - 1
+                Assert.Equal({"ER_OCP_Mask", "1.5000", "ER_Rasing_Mask", "2.5000"}, {Main.VenderForm.LB_110V_ErrOption.Text, Main.VenderForm.LB_110V_TestValue.Text, Main.VenderForm.LB_220V_ErrOption.Text, Main.VenderForm.LB_220V_TestValue.Text})
+                Main.VenderForm.CB_ER_Adapter.SelectedIndex = AD_Vendor.AD_Vendor_APPLE_18W - 1
+                Assert.Equal("", Main.VenderForm.LB_220V_ErrOption.Text)
+            End Sub)
+    End Sub
 End Class

@@ -102,10 +102,8 @@ Public Class PCBATests
 
     Private Sub TestBoard(ByVal Good As Boolean)
         Run(Sub() Fixture.Form_UI_Init())
-        Dim Record = StructureConverter.GetBytes(FixtureAdapter(Good))
-        For Index = 0 To (Record.Length + 57) \ 58 - 1
-            MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_AD_INFO, Record, Index))
-        Next
+        ' The tester sends its adapter record ahead of the results.
+        TesterFile("Adapter_INFO.bin", StructureConverter.GetBytes(FixtureAdapter(Good)))
         File.WriteAllLines(Path.Combine(TesterDir, "pcba_rsl.txt"), Board(Good))
         WaitFor(Function() Fixture.LB_TypeC_D_Vol_9V.Text <> "N / A" AndAlso Fixture.LB_LG_D_Vol_9V.Text <> "N / A")
     End Sub
