@@ -20,16 +20,24 @@ Public Class ModeTests
         Return Process.Start(Info)
     End Function
 
+    ''' <summary>
+    ''' Waits up to 40 seconds for the stand-in tester in Dir to log Text.
+    ''' </summary>
+    Private Sub WaitForLog(ByVal Dir As String, ByVal Text As String)
+        Dim Log = Path.Combine(Dir, "tester.log")
+        Dim Limit = Now.AddSeconds(40)
+        Do Until File.Exists(Log) AndAlso File.ReadAllText(Log).Contains(Text)
+            Assert.True(Now < Limit, "not logged: " & Text)
+            Threading.Thread.Sleep(200)
+        Loop
+    End Sub
+
     <Fact>
     Public Sub TheShenzhenStationBurnsEachTesterOnConnectWithTodayAsItsSalesDate()
         Dim Program = StartProgram("Shenzhen", False, "Model=MF001", Firmware, "Flash=2024.5.7.1")
         Try
             Dim Tester = Path.Combine(TesterDir, "Shenzhen", "tester")
-            Dim Limit = Now.AddSeconds(40)
-            Do Until File.Exists(Path.Combine(Tester, "tester.log")) AndAlso File.ReadAllText(Path.Combine(Tester, "tester.log")).Contains("sales date")
-                Assert.True(Now < Limit, "no update")
-                Threading.Thread.Sleep(200)
-            Loop
+            WaitForLog(Tester, "sales date")
             ' The same version is burnt all the same, and today goes in as the sales date.
             Assert.Equal(WeldaRio.My.Resources.APROM_s1, File.ReadAllBytes(Path.Combine(Tester, "APROM.bin")))
             Assert.Contains("sales date " & Now.ToString("yyyyMMdd"), File.ReadAllText(Path.Combine(Tester, "tester.log")))
@@ -43,11 +51,7 @@ Public Class ModeTests
         Dim Program = StartProgram("ZendaVo", True, "Model=MF001", "Firmware=2024.1.2.1", "Flash=2023.1.1.1")
         Try
             Dim Tester = Path.Combine(TesterDir, "ZendaVo", "tester")
-            Dim Limit = Now.AddSeconds(40)
-            Do Until File.Exists(Path.Combine(Tester, "tester.log")) AndAlso File.ReadAllText(Path.Combine(Tester, "tester.log")).Contains("APROM.bin written")
-                Assert.True(Now < Limit, "no update")
-                Threading.Thread.Sleep(200)
-            Loop
+            WaitForLog(Tester, "APROM.bin written")
             Assert.Equal(WeldaRio.My.Resources.PCBA_APROM_s, File.ReadAllBytes(Path.Combine(Tester, "APROM.bin")))
             Assert.Contains("cmd=62 data=" & BitConverter.ToString(BitConverter.GetBytes(CUInt(Now.ToString("yyyyMMdd")))), File.ReadAllText(Path.Combine(Tester, "tester.log")))
             ' PCBAFastBurn: the flash is not written, whatever its version.
