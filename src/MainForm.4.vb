@@ -333,7 +333,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BW_SEND_TEST()
-        USB_Packets.Clear()
+        SyncLock USB_Packets
+            USB_Packets.Clear()
+        End SyncLock
         If TestFlag = 1 Then
             EM_V2_Data = Nothing
             EM_V3_Data = Nothing
@@ -349,13 +351,15 @@ Partial Public Class MainForm
         Dim Packet As USB_Packet = StructureConverter.FromByte(Of USB_Packet)(RBuf, 3)
         g_USB.SetWriteEvent(Sub() g_USB.WriteData(CMD.SEND_USB_DATA_ASK, New Byte() {Packet.DataType, Packet.Index}))
         Dim Parts()() As Byte = Nothing
-        If Not USB_Packets.TryGetValue(Packet.DataType, Parts) OrElse Parts.Length <> Packet.Length Then
-            Parts = New Byte(Packet.Length - 1)() {}
-            USB_Packets(Packet.DataType) = Parts
-        End If
-        Parts(Packet.Index) = Packet.Data.Take(Packet.Size).ToArray
-        If Parts.Any(Function(Part) Part Is Nothing) Then Return
-        USB_Packets.Remove(Packet.DataType)
+        SyncLock USB_Packets
+            If Not USB_Packets.TryGetValue(Packet.DataType, Parts) OrElse Parts.Length <> Packet.Length Then
+                Parts = New Byte(Packet.Length - 1)() {}
+                USB_Packets(Packet.DataType) = Parts
+            End If
+            Parts(Packet.Index) = Packet.Data.Take(Packet.Size).ToArray
+            If Parts.Any(Function(Part) Part Is Nothing) Then Return
+            USB_Packets.Remove(Packet.DataType)
+        End SyncLock
         USB_Data_Done(Packet.DataType, Parts.SelectMany(Function(Part) Part).ToArray)
     End Sub
 

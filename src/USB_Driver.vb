@@ -214,9 +214,15 @@ Public Class USB_Driver
 
     End Function
 
+    ''' <summary>
+    ''' Called from the UI and the read worker while the write worker takes writes off the list,
+    ''' so adding and removing share a lock.
+    ''' </summary>
     Public Sub SetWriteEvent(ByVal Evt As Action)
 
-        WriteList.Add(Evt)
+        SyncLock WriteList
+            WriteList.Add(Evt)
+        End SyncLock
 
     End Sub
 
@@ -233,7 +239,9 @@ Public Class USB_Driver
         Try
             Do
                 WriteList(0).Invoke()
-                WriteList.Remove(WriteList(0))
+                SyncLock WriteList
+                    WriteList.Remove(WriteList(0))
+                End SyncLock
             Loop While WriteList.Count > 0
         Catch ex As Exception
             Debug.Print(String.Format("WriteList.Count:{0}", WriteList.Count))

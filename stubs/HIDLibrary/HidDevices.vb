@@ -41,7 +41,10 @@ Namespace HIDLibrary
 
         Public Function Write(ByVal Data As Byte()) As Boolean
             If Not (IsOpen AndAlso Device.IsPlugged) Then Return False
-            Device.Receive(Data)
+            ' One report at a time, as over the cable, whichever thread writes.
+            SyncLock Device
+                Device.Receive(Data)
+            End SyncLock
             Return True
         End Function
 
