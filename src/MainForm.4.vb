@@ -494,7 +494,7 @@ Partial Public Class MainForm
     ''' dumps for EmarkerForm, C_DATA.txt for EnginerringForm's 源碼.
     ''' </summary>
     Private Sub BTN_FailReport_Click(sender As Object, e As EventArgs) Handles BTN_FailReport.Click
-        If TB_CableEngineerCode.Text = "" AndAlso TB_Description.Text <> "Emarker读取" Then Return
+        If Not ReportChk Then Return
         Dim Message As String = InputBox("请描述问题", "错误回报")
         If Message = "" Then Return
         Dim Data() As Byte = StructureConverter.GetBytes(C_INFO.obj)
@@ -512,7 +512,7 @@ Partial Public Class MainForm
     ''' as 輸入AD_Test_Log_Bin reads it.
     ''' </summary>
     Private Sub BTN_AdapterFailReport_Click(sender As Object, e As EventArgs) Handles BTN_AdapterFailReport.Click
-        If TB_AdapterEngineerCode.Text = "" Then Return
+        If Not ReportChk Then Return
         Dim Message As String = InputBox("请描述问题", "错误回报")
         If Message = "" Then Return
         Dim Files() As String = {
@@ -523,16 +523,8 @@ Partial Public Class MainForm
         Array.ForEach(Files, AddressOf IO.File.Delete)
     End Sub
 
-    Private Sub BTN_VendorCheck_Click(sender As Object, e As EventArgs) Handles BTN_VendorCheck.Click
+    Private Sub BTN_VendorCheck_Click(sender As Object, e As EventArgs) Handles BTN_VendorCheck.Click, TB_AdapterEngineerCode.Click
         VenderForm.Show()
-    End Sub
-
-    ''' <summary>
-    ''' Opens the adapter identification window with the current record added.
-    ''' </summary>
-    Private Sub TB_AdapterEngineerCode_Click(sender As Object, e As EventArgs) Handles TB_AdapterEngineerCode.Click
-        VenderForm.Show()
-        If TB_AdapterEngineerCode.Text <> "" Then VenderForm.Set_AD_INFO(AD_INFO)
     End Sub
 
     Private Sub BTN_CopyCode_Click(sender As Object, e As EventArgs) Handles BTN_CopyCode.Click

@@ -15,10 +15,13 @@ Public Class AdapterTests
                 Assert.Equal("9.00 V 2.22 A", Main.FLP_PD_SupVolt.Controls(1).Text)
                 Assert.NotNull(Main.PB_Adapter_Score_1.Image)
             End Sub)
-        ' The code as the page shows it, typed into 輸入工程代碼, and once with a typing error.
+        ' The code box opens the window and adds nothing; the code as the page shows it is typed
+        ' into 輸入工程代碼, and once with a typing error.
         Dim Code = Run(Function() Main.TB_AdapterEngineerCode.Text)
-        Click(Function() Main.TB_AdapterEngineerCode)
         Dim Count = Run(Function() CInt(Main.VenderForm.LB_TestCount.Text))
+        Click(Function() Main.TB_AdapterEngineerCode)
+        Click(Function() Main.TB_AdapterEngineerCode)
+        Assert.True(Run(Function() Main.VenderForm.Visible))
         Answer(Code)
         Run(Sub() Main.VenderForm.BTN_FactoryCode_Input.PerformClick())
         Assert.Equal(Count + 1, Run(Function() CInt(Main.VenderForm.LB_TestCount.Text)))

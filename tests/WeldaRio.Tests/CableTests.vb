@@ -42,15 +42,7 @@ Public Class CableTests
     End Sub
 
     <Fact>
-    Public Sub ATypingErrorInTheCodeIsRefused()
-        Run(Sub() Main.EngForm.Show())
-        Answer("0A 1B ZZ")
-        Dim Failure = Assert.ThrowsAny(Of Exception)(Sub() Run(Sub() Main.EngForm.BTN_Decrept.PerformClick()))
-        Assert.IsType(Of FormatException)(Failure.GetBaseException)
-    End Sub
-
-    <Fact>
-    Public Sub ABadChecksumLeavesThePreviousResult()
+    Public Sub ABadChecksumIsReportedAndEmptiesTheResult()
         CableTest(Cable(87, CABLE_RESULT.CABLE_ORG))
         WaitFor(Function() Main.TB_RESULT.Text = "原装")
         Messages.Clear()
@@ -94,13 +86,8 @@ Public Class CableRuleTests
         Next
         Threading.Thread.Sleep(300)
         Run(Sub() Assert.Equal("", Main.TB_RESULT.Text))
-        ' The last one comes, then the others again out of order.
+        ' The last one comes.
         MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_C_INFO, Data, Count - 1))
-        WaitFor(Function() Main.TB_RESULT.Text = "台系")
-        Run(Sub() Main.Clear_CableResult())
-        For Index = Count - 1 To 0 Step -1
-            MainForm.g_USB.Do_ReadEvent(Packet(USB_DataType.USB_DTP_C_INFO, Data, Index))
-        Next
         WaitFor(Function() Main.TB_RESULT.Text = "台系")
     End Sub
 

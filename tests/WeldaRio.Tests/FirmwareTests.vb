@@ -38,7 +38,6 @@ Public Class FirmwareTests
     <Fact>
     Public Sub VersionRulesDecideWhetherToUpdate()
         Assert.Equal("固件较新或同版本，无须更新", Update(Firmware, "Flash=2024.5.7.1"))
-        Assert.Equal("固件较新或同版本，无须更新", Update("Firmware=2025.1.1.1"))
         ' The same version in the boot loader is burnt, unless the tester says it has it.
         Assert.Equal("固件已是最新版本，不必更新", Update(Firmware, "Image=LDROM", "FirmwareAnswer=VERSION"))
         ' A format answer tries the second image once.

@@ -81,10 +81,16 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyMessageSendsNothingAndTheSubjectNamesTheModel()
+    Public Sub NothingIsSentBeforeAResultOrWithoutAMessageAndTheSubjectNamesTheModel()
+        ' Before any result (as at the start) neither report asks for a message.
+        Run(Sub() Main.ReportChk = False)
+        Dim Mails = Directory.GetDirectories(MailDir)
+        Answer("before a test")
+        Run(Sub() Main.BTN_FailReport.PerformClick())
+        Run(Sub() Main.BTN_AdapterFailReport.PerformClick())
+        Assert.Equal({"before a test"}, Unused())
         CableTest(Cable(61, CABLE_RESULT.CABLE_ORG))
         WaitFor(Function() Main.TB_RESULT.Text = "原装")
-        Dim Mails = Directory.GetDirectories(MailDir)
         Messages.Clear()
         Answer("")
         Run(Sub() Main.BTN_FailReport.PerformClick())

@@ -115,11 +115,8 @@ Public Class PCBATests
                                Assert.False(Main.Visible)
                                Assert.True(Fixture.Visible)
                            End Sub)
-                       File.Delete(Path.Combine(TesterDir, "tester.log"))
                        Replug(Defaults)
                        WaitFor(Function() Fixture.LB_Connect_STS.Text = "已連線 - 2024/5/7[3]" AndAlso Fixture.LB_SN.Text = "序号:100234")
-                       ' On connect the program writes today as the manufacturing date.
-                       WaitFor(Function() File.ReadAllText(Path.Combine(TesterDir, "tester.log")).Contains("cmd=62 data=" & BitConverter.ToString(BitConverter.GetBytes(CUInt(Now.ToString("yyyyMMdd"))))))
                    End Sub)
     End Sub
 

@@ -90,6 +90,16 @@ Public Module UI
         End SyncLock
     End Sub
 
+    ''' <summary>
+    ''' Takes back the answers that no dialog asked for.
+    ''' </summary>
+    Public Function Unused() As String()
+        SyncLock Answers
+            Unused = Answers.ToArray
+            Answers.Clear()
+        End SyncLock
+    End Function
+
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList
             If Not Dialog.Modal OrElse Not Dialog.Visible Then Continue For
