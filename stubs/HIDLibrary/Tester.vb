@@ -195,8 +195,6 @@ Public Class Tester
         Select Case Command
             Case &H10   ' CONNECT_CHK
                 Send(&H11, {Image}, Version("Firmware"), Version("Flash"))
-            Case &H34   ' FIRMWARE_VER
-                Send(&H35, Version("Firmware"), Version("Flash"))
             Case &H66   ' SEND_READ_INFO
                 Send(&H67, Number("Serial"), Number("MfgDate"), Number("SalesDate"), Number("HwVersion"))
             Case &HE1   ' SEND_USB_DATA_ASK: the program has a packet
@@ -257,7 +255,8 @@ Public Class Tester
     End Sub
 
     Private Sub UploadsDone()
-        For Each Upload In Uploads
+        ' The PD record (&HFC) goes ahead of the adapter record (&HFB), as after a test.
+        For Each Upload In Uploads.OrderByDescending(Function(Item) Item.Key)
             Dim Name As String = If(Upload.Key = &HFA, "RCV_TEST_INFO", If(Upload.Key = &HFB, "RCV_AD_INFO", "RCV_PD_INFO"))
             File.WriteAllBytes(Path.Combine(Folder, Name & ".bin"), Upload.Value.ToArray)
             Log(Name & " received; sent back as it came (the stand-in does not judge it)")
