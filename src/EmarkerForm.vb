@@ -273,9 +273,8 @@ Public Class EmarkerForm
         ' Three files are picked in turn: cable info, then V2 data, then V3 data. Cancelling any
         ' dialog stops the load, and the display is left unchanged.
         If ofb.ShowDialog = DialogResult.OK Then
-            ' Any exception in the chain is swallowed, so the fields keep whatever they showed
-            ' before and no message appears. DataClear only runs after all three files have been
-            ' read.
+            ' Any exception in the chain is shown in a message box, and the fields keep whatever
+            ' they showed before. DataClear only runs after all three files have been read.
             Try
                 fs = New FileStream(ofb.FileName, FileMode.Open, FileAccess.Read)
                 ' Only the marshalled size of CABLE_INFO is read, and any bytes past it are
@@ -285,6 +284,7 @@ Public Class EmarkerForm
                 For i As Integer = 0 To readdata.Length - 1
                     readdata(i) = fs.ReadByte
                 Next
+                fs.Close()
                 Cable_C_DATA.FromByte(readdata)
 
                 ofb = New OpenFileDialog()
@@ -299,6 +299,7 @@ Public Class EmarkerForm
                     For i As Integer = 0 To readdata.Length - 1
                         readdata(i) = fs.ReadByte
                     Next
+                    fs.Close()
 
                     PD_Emarker_Data_V2 = StructureConverter.FromByte(Of Cable_USBAC_TypeDefine.PD_EMarker)(readdata)
 
@@ -313,6 +314,7 @@ Public Class EmarkerForm
                         For i As Integer = 0 To readdata.Length - 1
                             readdata(i) = fs.ReadByte
                         Next
+                        fs.Close()
 
                         PD_Emarker_Data_V3 = StructureConverter.FromByte(Of Cable_USBAC_TypeDefine.PD_EMarker)(readdata)
 
@@ -337,8 +339,8 @@ Public Class EmarkerForm
                 End If
 
             Catch ex As Exception
-
-
+                fs?.Close()
+                MainForm.Msg_Box(ex.ToString)
             End Try
         End If
     End Sub
@@ -352,6 +354,7 @@ Public Class EmarkerForm
                 For i As Integer = 0 To readdata.Length - 1
                     readdata(i) = fs.ReadByte
                 Next
+                fs.Close()
 
                 Dim PD_Emarker_Data As New Cable_USBAC_TypeDefine.PD_EMarker
                 PD_Emarker_Data = StructureConverter.FromByte(Of Cable_USBAC_TypeDefine.PD_EMarker)(readdata)

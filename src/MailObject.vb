@@ -7,7 +7,7 @@ Imports System.Text
 ''' </summary>
 Public Class MailObject
     Const account As String = "reports@mail.example"
-    Const password As String = "<SMTP_PASSWORD>"
+    ReadOnly password As String = My.Settings.SmtpPassword
     ReadOnly smtp As String = My.Settings.SmtpHost
 
     Dim C_INFO As CABLE_INFO_OBJ
@@ -125,12 +125,13 @@ Public Class MailObject
         End Try
 
         ' Runs after both success and failure. Disposing the message releases the file handles its
-        ' attachments hold, which must happen before File.Delete can remove the file. Errors here
-        ' are ignored.
+        ' attachments hold, which must happen before File.Delete can remove the file; disposing the
+        ' client closes its connection. Errors here are ignored.
         Try
             attachment.Dispose()
             Mail.Dispose()
             System.IO.File.Delete(Mail_AttrPath)
+            SMTP_Client?.Dispose()
         Catch ex As Exception
 
         End Try
@@ -222,6 +223,7 @@ Public Class MailObject
             attachment.Dispose()
             Mail.Dispose()
             System.IO.File.Delete(Mail_AttrPath)
+            SMTP_Client?.Dispose()
         Catch ex As Exception
 
         End Try

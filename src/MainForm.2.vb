@@ -216,8 +216,10 @@ Partial Public Class MainForm
             R = String.Format("> {0}　A", 3)
         ElseIf Current > 2 Then
             R = String.Format("> {0}　A", 2)
-        ElseIf Current > 0.1 Then
+        ElseIf Current > 1 Then
             R = String.Format("> {0}　A", 1)
+        ElseIf Current > 0.1 Then
+            R = String.Format("> {0}　A", 0.1)
         Else
             R = String.Format("{0}　A", 0)
         End If

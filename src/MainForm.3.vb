@@ -70,8 +70,8 @@ Partial Public Class MainForm
                     tmpStr = ""
                     Dim sr As System.IO.StreamReader
                     ' Collects each text between data-name=" (11 characters) and .rar", one per
-                    ' line. Example: data-name="Tool_V1.2.rar" gives Tool_V1.2. Cutting at .rar
-                    ' moves the search past the match.
+                    ' line. Example: data-name="Tool_V1.2.rar" gives Tool_V1.2. Cutting after
+                    ' .rar" (5 characters) moves the search past the match.
                     sr = New System.IO.StreamReader(WebBrowser1.DocumentStream, System.Text.Encoding.UTF8)
                     SD_Data = sr.ReadToEnd
                     While True
@@ -83,10 +83,10 @@ Partial Public Class MainForm
                         Else
                             While SD_Data.Contains("data-name=")
                                 IdxF = SD_Data.IndexOf("data-name=""")
-                                IdxR = SD_Data.IndexOf(".rar""")
-                                If Not IdxF = 0 And Not IdxR = 0 Then
+                                IdxR = SD_Data.IndexOf(".rar""", IdxF)
+                                If Not IdxF = -1 And Not IdxR = -1 Then
                                     tmpStr = tmpStr + SD_Data.Substring(IdxF + 11, IdxR - (IdxF + 11)) + vbCrLf
-                                    SD_Data = SD_Data.Substring(IdxR)
+                                    SD_Data = SD_Data.Substring(IdxR + 5)
                                 Else
                                     SD_Data = ""
                                     Exit While
@@ -472,10 +472,14 @@ Exit_BW_FWUpdate:
     End Function
 
     ''' <summary>
-    ''' Answers every resolve request with the embedded HIDLibrary, whatever assembly was asked for.
+    ''' Answers a request for HIDLibrary with the embedded copy, loaded once; any other request is
+    ''' left to the runtime.
     ''' </summary>
     Private Function OnAssemblyResolve(ByVal sender As Object, ByVal args As System.ResolveEventArgs) As System.Reflection.Assembly
-        Return System.Reflection.Assembly.Load(My.Resources.HIDLibrary)
+        If New System.Reflection.AssemblyName(args.Name).Name <> "HIDLibrary" Then Return Nothing
+        If HIDLibraryAssembly Is Nothing Then HIDLibraryAssembly = System.Reflection.Assembly.Load(My.Resources.HIDLibrary)
+        Return HIDLibraryAssembly
     End Function
+    Private HIDLibraryAssembly As System.Reflection.Assembly
 
 End Class

@@ -45,6 +45,7 @@ Partial Public Class MainForm
         Dim sAppName As String = My.Application.Info.AssemblyName + ".exe"
         Dim browserControl As New WebBrowser
         Dim IE_BASEVERSION = browserControl.Version.Major
+        browserControl.Dispose()
         Dim IE_Version As Integer
         Select Case IE_BASEVERSION
             Case 8
@@ -70,6 +71,7 @@ Partial Public Class MainForm
         ' With False, DeleteValue does nothing when the value is already gone; when CreateBrowserKey
         ' wrote nothing the key may be missing too.
         regkey?.DeleteValue(Process.GetCurrentProcess.ProcessName + ".exe", False)
+        regkey?.Close()
     End Sub
 
     Public Sub BrowserSetting(ByVal Browser As WebBrowser, ByVal EN As Boolean)
@@ -121,8 +123,8 @@ Partial Public Class MainForm
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The steps depend on this order, since UI_Event_Init resets labels that MainForm_Init
-        ' sets up. An exception skips every later step, such as starting the workers, and is only
-        ' printed.
+        ' sets up. An exception skips every later step, such as starting the workers, and is shown
+        ' to the user.
         Try
             T_MSEC = Now.Ticks
             MainForm_Init()
@@ -138,6 +140,7 @@ Partial Public Class MainForm
             End If
         Catch ex As Exception
             Debug.Print(ex.ToString)
+            Msg_Box(ex.ToString)
         End Try
     End Sub
 

@@ -142,7 +142,7 @@ Public Class StructureConverter
         Dim length As Integer = Marshal.SizeOf(Data)
         Dim bytes(length - 1) As Byte
         Dim ptr As IntPtr = Marshal.AllocHGlobal(length)
-        Marshal.StructureToPtr(Data, ptr, True)
+        Marshal.StructureToPtr(Data, ptr, False)
         Marshal.Copy(ptr, bytes, 0, length)
         Marshal.FreeHGlobal(ptr)
         Return bytes

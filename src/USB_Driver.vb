@@ -189,7 +189,7 @@ Public Class USB_Driver
     ''' </summary>
     Public Function Do_ReadEvent(ByVal RBuf() As Byte) As Boolean
 
-        Dim ExistEvent As Boolean = True
+        Dim ExistEvent As Boolean = False
         For cnt = 0 To ReadList.Count - 1
             Dim ReadFmt As ReadFormat = ReadList.Item(cnt)
             '判斷回傳值符合

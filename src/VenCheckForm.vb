@@ -370,14 +370,16 @@ Public Class VenCheckForm
             Dim sr As IO.FileStream = New IO.FileStream(obj.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             ' Reads exactly as many bytes as the structure, and extra file bytes are ignored.
             ' ReadByte returns -1 past end of file, which cannot be stored in a Byte, so a short
-            ' file throws and the empty Catch leaves AD_ERR_INFO unchanged.
+            ' file throws, which is shown, and AD_ERR_INFO stays unchanged.
             Dim bData As Byte() = New Byte(Marshal.SizeOf(MainForm.AD_ERR_INFO) - 1) {}
-            For i As Integer = 0 To bData.Length - 1
-                bData(i) = CInt(sr.ReadByte())
-            Next
+            Using sr
+                For i As Integer = 0 To bData.Length - 1
+                    bData(i) = CInt(sr.ReadByte())
+                Next
+            End Using
             MainForm.AD_ERR_INFO = StructureConverter.FromByte(Of Vendor_Typedefine.STR_AD_ERR_INFO)(bData)
         Catch ex As Exception
-
+            MainForm.Msg_Box(ex.ToString)
         End Try
     End Sub
     Private Sub BTN_PD_INFO_Input_Click(sender As Object, e As EventArgs) Handles BTN_PD_INFO_Input.Click
@@ -386,13 +388,20 @@ Public Class VenCheckForm
         }
         If obj.ShowDialog() = DialogResult.OK Then
             ' Reads exactly one PD_INFO_Byte structure from the start of the file, then pairs it
-            ' with the last loaded adapter record for the main form.
+            ' with the last loaded adapter record for the main form. A file shorter than the
+            ' structure is reported and changes nothing shown.
             Tmp_PD_INFO = New PD_INFO_OBJ
-            Dim sr As IO.FileStream = New IO.FileStream(obj.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             Dim bData As Byte() = New Byte(Marshal.SizeOf(Tmp_PD_INFO.obj) - 1) {}
-            For i As Integer = 0 To bData.Length - 1
-                bData(i) = CInt(sr.ReadByte())
-            Next
+            Try
+                Using sr As IO.FileStream = New IO.FileStream(obj.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                    For i As Integer = 0 To bData.Length - 1
+                        bData(i) = CInt(sr.ReadByte())
+                    Next
+                End Using
+            Catch ex As Exception
+                MainForm.Msg_Box(ex.ToString)
+                Return
+            End Try
             Tmp_PD_INFO.obj = StructureConverter.FromByte(Of Adapter_TypeDefine.PD_INFO_Byte)(bData)
             Tmp_PD_INFO.ConvertToString()
             MainForm.VenderForm.Visible = True
@@ -414,18 +423,20 @@ Public Class VenCheckForm
             Dim sr As IO.FileStream = New IO.FileStream(obj.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             Dim bData As Byte() = New Byte(Marshal.SizeOf(Fac_Code) - 1) {}
             ' This loop runs over the file length, not the buffer. A shorter file leaves the
-            ' trailing bytes zero. A longer one throws and is swallowed, leaving TMP_AD_INFO as
+            ' trailing bytes zero. A longer one throws, which is shown, leaving TMP_AD_INFO as
             ' reset above.
-            For i As Long = 0 To sr.Length - 1
-                bData(i) = CInt(sr.ReadByte())
-            Next
+            Using sr
+                For i As Long = 0 To sr.Length - 1
+                    bData(i) = CInt(sr.ReadByte())
+                Next
+            End Using
             Fac_Code = StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(bData)
             Fac_Code = EngineeringCode_Define.EngineeringDecrypt(Fac_Code)
             TMP_AD_INFO = StructureConverter.FromByte(Of Adapter_INFO)(Fac_Code.Data)
             Set_AD_INFO(TMP_AD_INFO)
             MainForm.AD_INFO_TO_UI(TMP_AD_INFO)
         Catch ex As Exception
-
+            MainForm.Msg_Box(ex.ToString)
         End Try
     End Sub
     Private Sub AD_Test_Log_Show(TMP_AD_Test_Log As STR_Adapter_Test_Log)
@@ -489,14 +500,16 @@ Public Class VenCheckForm
             Dim bData As Byte() = New Byte(Marshal.SizeOf(AD_Test_Log) - 1) {}
             ' Same length handling as the engineering-code file. The whole buffer is decrypted
             ' before it is read as a structure.
-            For i As Long = 0 To sr.Length - 1
-                bData(i) = sr.ReadByte()
-            Next
+            Using sr
+                For i As Long = 0 To sr.Length - 1
+                    bData(i) = sr.ReadByte()
+                Next
+            End Using
             bData = Decrypt.DecryptData(bData)
             AD_Test_Log = StructureConverter.FromByte(Of STR_Adapter_Test_Log)(bData)
             AD_Test_Log_Show(AD_Test_Log)
         Catch ex As Exception
-
+            MainForm.Msg_Box(ex.ToString)
         End Try
     End Sub
     Private Sub F_AD_INFO_Show(TMP_AD_INFO As Factory_AD_INFO)

@@ -21,7 +21,7 @@ Public Class WinAPI
     Public Const WM_GETTEXT As Integer = &HD
     Public Const WM_LBUTTONDOWN As Integer = &H201
     Public Const WM_LBUTTONUP As Integer = &H202
-    Declare Function SendMessage Lib "user32" Alias "PostMessageA" (ByVal hwnd As Integer, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Declare Function SendMessageByStringBuilder Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As System.Text.StringBuilder) As Integer
     Declare Function PostMessage Lib "user32" Alias "PostMessageA" (ByVal hwnd As Integer, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     '发送信息给目标窗体
@@ -87,12 +87,12 @@ Public Class WinAPI
     Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As Integer) As Integer
 
     '窗体属性
-    Declare Function GetNextWindow Lib "user32" Alias "GetNextWindow" (ByVal hWnd As String, ByVal wCmd As String) As Integer
+    Declare Function GetNextWindow Lib "user32" Alias "GetWindow" (ByVal hWnd As IntPtr, ByVal wCmd As Integer) As Integer
     Declare Function GetDlgItemText Lib "user32" Alias "GetDlgItemTextA" (ByVal nID As Integer, ByVal nIDDlgItem As Integer, ByVal lpString As String, ByVal nMaxCount As Integer) As Integer
 
     Private Const ICP_Password As String = "PASSWORD_PLACEHOLDER"
 
-    Function FindObj(ByVal hwnd As Integer, ByVal name As String, Optional ByVal CName As String = "", Optional ByVal NextV As UShort = 0) As Integer
+    Function FindObj(ByVal hwnd As Integer, ByVal name As String, Optional ByVal CName As String = "", Optional ByRef NextV As UShort = 0) As Integer
         'name 控件名字
         'Cname 控件类名
         'NextV 读取第几个控件，1表示第二个（如果相同名字的控件有多个，按顺序读取）最高位为1则返回列数目
@@ -117,9 +117,9 @@ Public Class WinAPI
             liststring = newWindowTitle.ToString
 
             ' When the top bit of NextV is set, it carries the remaining skip count in its low 15
-            ' bits.
-            If (NextV And &H8000) Then
-                If (NextV Xor 0) <> 0 Then
+            ' bits, and only a window whose title matches counts.
+            If (NextV And &H8000) AndAlso CName = "" AndAlso Mid(liststring, 1, name.Length) = name Then
+                If (NextV And &H7FFF) = 0 Then
                     '返回数目
                     Return i
                 Else
@@ -142,7 +142,7 @@ Public Class WinAPI
                             ' class name, compared in full rather than as a prefix.
                             liststring = newWindowTitle.ToString
                             If CName = liststring Then
-                                If NextV = 0 Then
+                                If (NextV And &H7FFF) = 0 Then
                                     Return i
                                 Else
                                     ' Example: NextV = 2 on a match becomes &H8002 - 1 = &H8001.
@@ -154,8 +154,8 @@ Public Class WinAPI
                 End If
             End If
 
-            ' Depth-first search into the children of i. NextV is passed ByVal, so a count changed
-            ' inside the child search does not carry back to the next sibling here.
+            ' Depth-first search into the children of i. NextV is passed ByRef, so a count changed
+            ' inside the child search carries back to the next sibling here.
             nextHwnd = FindObj(i, name, CName, NextV)
             If nextHwnd <> 0 Then
                 Return nextHwnd

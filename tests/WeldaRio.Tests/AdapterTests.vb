@@ -34,6 +34,24 @@ Public Class AdapterTests
         ' 要求測試結果 asks the tester for its record, which is added.
         Run(Sub() Main.VenderForm.BTN_Get_EngineerCode.PerformClick())
         WaitFor(Function() Main.VenderForm.LB_TestCount.Text = CStr(Count + 2))
+
+        ' A PD_INFO file shorter than its structure is reported, and the page stays as it was.
+        Dim ShortFile = Path.Combine(TesterDir, "short.bin")
+        File.WriteAllBytes(ShortFile, New Byte(9) {})
+        Messages.Clear()
+        Answer(ShortFile)
+        Run(Sub() Main.VenderForm.BTN_PD_INFO_Input.PerformClick())
+        Assert.Contains("OverflowException", Messages.Single)
+        Run(Sub() Assert.StartsWith("Power Adapter", Main.TB_ProductName.Text))
+    End Sub
+
+    <Fact>
+    Public Sub AnEngineeringCodeGivesBackEveryByte()
+        Dim Data = Enumerable.Range(0, 256).Select(Function(Value) CByte(Value)).ToArray
+        Dim Code = EngineeringCode_Define.EngineeringEncrypt(Data).ToList
+        Code.AddRange(New Byte(Runtime.InteropServices.Marshal.SizeOf(GetType(Adapter_TypeDefine.FactoryCode)) - Code.Count - 1) {})
+        Dim Back = EngineeringCode_Define.EngineeringDecrypt(StructureConverter.FromByte(Of Adapter_TypeDefine.FactoryCode)(Code))
+        Assert.Equal(Data, Back.Data.Take(Data.Length))
     End Sub
 
     <Fact>
