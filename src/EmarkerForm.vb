@@ -1,8 +1,6 @@
 Imports System.IO
 Imports System.Runtime.InteropServices
-Imports HID_USB
 Imports WeldaRio.Cable_USBAC_TypeDefine
-Imports HID_USB.HID_DATA
 
 Public Class EmarkerForm
     Private Sub DataClear(Obj As Control)

@@ -67,7 +67,6 @@ Public Class EnginerringForm
         Dim TempErr As UInt16
         Dim iVerf As Integer
         Dim VerfStr() As String
-        Dim CBBitMapInfo() As String
 
         ' The display object is rebuilt from the structure's bytes, so every field below is read
         ' from the same layout as Data.
@@ -82,27 +81,27 @@ Public Class EnginerringForm
         Me.TB_ASN.Text = TempInfo.ASN
         ' Bytes &H11 to &H13 are also shown on their own as two-digit uppercase hex, so 10 shows
         ' as "0A".
-        Me.TB_ASN_1.Text = Convert.ToString(TempInfo.obj.ASN(&H11), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_ASN_2.Text = Convert.ToString(TempInfo.obj.ASN(&H12), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_ASN_3.Text = Convert.ToString(TempInfo.obj.ASN(&H13), 16).ToString.PadLeft(2, CChar("0")).ToUpper
+        Me.TB_ASN_1.Text = Convert.ToString(TempInfo.obj.ASN(&H11), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_ASN_2.Text = Convert.ToString(TempInfo.obj.ASN(&H12), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_ASN_3.Text = Convert.ToString(TempInfo.obj.ASN(&H13), 16).PadLeft(2, "0"c).ToUpper
 
         Me.TB_MSN.Text = TempInfo.MSN
-        Me.TB_MSN_1.Text = Convert.ToString(TempInfo.obj.MSN(&H11), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_MSN_2.Text = Convert.ToString(TempInfo.obj.MSN(&H12), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_MSN_3.Text = Convert.ToString(TempInfo.obj.MSN(&H13), 16).ToString.PadLeft(2, CChar("0")).ToUpper
+        Me.TB_MSN_1.Text = Convert.ToString(TempInfo.obj.MSN(&H11), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_MSN_2.Text = Convert.ToString(TempInfo.obj.MSN(&H12), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_MSN_3.Text = Convert.ToString(TempInfo.obj.MSN(&H13), 16).PadLeft(2, "0"c).ToUpper
 
         Me.TB_SMA.Text = TempInfo.SMA
-        Me.TB_SMA_1.Text = Convert.ToString(TempInfo.obj.SMA(&H11), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_SMA_2.Text = Convert.ToString(TempInfo.obj.SMA(&H12), 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_SMA_3.Text = Convert.ToString(TempInfo.obj.SMA(&H13), 16).ToString.PadLeft(2, CChar("0")).ToUpper
+        Me.TB_SMA_1.Text = Convert.ToString(TempInfo.obj.SMA(&H11), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_SMA_2.Text = Convert.ToString(TempInfo.obj.SMA(&H12), 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_SMA_3.Text = Convert.ToString(TempInfo.obj.SMA(&H13), 16).PadLeft(2, "0"c).ToUpper
 
         Me.TB_IDSN.Text = TempInfo.SN
 
         ' PadLeft only sets a minimum of two digits; wider values show all their digits.
-        Me.TB_VID.Text = Convert.ToString(TempInfo.obj.VID, 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_PID.Text = Convert.ToString(TempInfo.obj.PID, 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_REV.Text = Convert.ToString(TempInfo.obj.REV, 16).ToString.PadLeft(2, CChar("0")).ToUpper
-        Me.TB_AV.Text = Convert.ToString(TempInfo.obj.AV, 16).ToString.PadLeft(2, CChar("0")).ToUpper
+        Me.TB_VID.Text = Convert.ToString(TempInfo.obj.VID, 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_PID.Text = Convert.ToString(TempInfo.obj.PID, 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_REV.Text = Convert.ToString(TempInfo.obj.REV, 16).PadLeft(2, "0"c).ToUpper
+        Me.TB_AV.Text = Convert.ToString(TempInfo.obj.AV, 16).PadLeft(2, "0"c).ToUpper
 
         Me.TB_ProductCode.Text = TempInfo.CIPH2
         Me.TB_Description.Text = TempInfo.CIPH3
@@ -230,10 +229,8 @@ Public Class EnginerringForm
         ' ID_LIMIT_VAL(0) to (4). The list box above shows four limits, but the log keeps five.
         VerfStr = {TempInfo.SN, TempInfo.ASN, CStr(CByte(TempInfo.obj.RESULT)), CStr(CByte(TempInfo.obj.PW_Type)), CStr(CByte(TempInfo.obj.PW_RESULT)), CStr(TempInfo.obj.TP_VERIFY), CStr(TempInfo.obj.ID_LIMIT_VAL(0)), CStr(TempInfo.obj.ID_LIMIT_VAL(1)), CStr(TempInfo.obj.ID_LIMIT_VAL(2)), CStr(TempInfo.obj.ID_LIMIT_VAL(3)), CStr(TempInfo.obj.ID_LIMIT_VAL(4))}
 
-        CBBitMapInfo = VerfStr
-
         s.Write(CInt(TempInfo.obj.Score))
-        For Each word As String In CBBitMapInfo
+        For Each word As String In VerfStr
             s.Write("," & word)
         Next
         s.WriteLine()
@@ -263,7 +260,7 @@ Public Class EnginerringForm
 
         ' Expects hex bytes split by single spaces. A doubled space, a non-hex token or a value
         ' above FF makes Convert.ToByte throw.
-        Dim StrToBytes() As String = InpStr.Split(CChar(" "))
+        Dim StrToBytes() As String = InpStr.Split(" "c)
         ' VB sizes arrays by upper bound, so there is one more byte than tokens and it stays zero:
         ' "0A 1B" gives {&H0A, &H1B, 0}.
         Dim DataArray(StrToBytes.Length()) As Byte
@@ -298,7 +295,7 @@ Public Class EnginerringForm
         If String.IsNullOrEmpty(str) = True Then
             Exit Sub
         End If
-        Dim StrToBytes() As String = str.Split(CChar(" "))
+        Dim StrToBytes() As String = str.Split(" "c)
         Dim DataArray(StrToBytes.Length()) As Byte
         Dim i As Integer
 
@@ -351,7 +348,7 @@ Public Class EnginerringForm
 
             xIndex += xlen
             sxIndex += 1
-            MainForm.g_USB.WriteData(&HFA, UI_Data)
+            MainForm.g_USB.WriteData(CMD.RCV_TEST_INFO, UI_Data)
             If rest = True Then
                 Exit Do
             End If

@@ -86,10 +86,10 @@ Public Class MailObject
 
             Dim tmpVID, tmpPID, tmpREV, tmpAV As String
             ' Lower-case hex padded to at least two digits: 10 gives "0a" and 1452 gives "5ac".
-            tmpVID = Convert.ToString(C_INFO.obj.VID, 16).ToString.PadLeft(2, "0")
-            tmpPID = Convert.ToString(C_INFO.obj.PID, 16).ToString.PadLeft(2, "0")
-            tmpREV = Convert.ToString(C_INFO.obj.REV, 16).ToString.PadLeft(2, "0")
-            tmpAV = Convert.ToString(C_INFO.obj.AV, 16).ToString.PadLeft(2, "0")
+            tmpVID = Convert.ToString(C_INFO.obj.VID, 16).PadLeft(2, "0")
+            tmpPID = Convert.ToString(C_INFO.obj.PID, 16).PadLeft(2, "0")
+            tmpREV = Convert.ToString(C_INFO.obj.REV, 16).PadLeft(2, "0")
+            tmpAV = Convert.ToString(C_INFO.obj.AV, 16).PadLeft(2, "0")
 
             Mail.Body = Mail.Body & "<div><b>CHIP</b>：" & C_INFO.ID & "</div>"
             Mail.Body = Mail.Body & "<div><b>VID</b>：" & tmpVID & "  "

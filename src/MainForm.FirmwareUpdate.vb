@@ -128,9 +128,7 @@ Partial Public Class MainForm
     Public Sub BW_FWUpdate()
         Dim g_Cunt As Byte
         Dim idx As Int32
-        Dim B1, B2 As Byte
-        Dim i, j, k As Int32
-        Dim tmpV1, tmpV2 As UInteger
+        Dim tmpV2 As UInteger
         Dim tmpByte, tmpByte1, tmpByte2 As Byte()
 
         FWUpdateState()
@@ -257,7 +255,6 @@ Partial Public Class MainForm
                 End If
                 g_Cunt = 60
                 tmpByte = New Byte(g_Cunt - 1) {}
-                Static ttcount As UInteger = 0
                 ' Chunks are 60 bytes. The last chunk copies only the remainder but the buffer
                 ' stays 60 long, so the tail is zero. Example: size 1000 at offset 973 sends 27
                 ' bytes plus 33 zeros.
@@ -267,7 +264,6 @@ Partial Public Class MainForm
                 For idx = 0 To g_Cunt - 1
                     tmpByte(idx) = g_FW_Data((g_offset) + idx)
                 Next
-                ttcount += g_Cunt
                 g_USB.WriteData(EP_Def.CMD_UPDATE_FW_DATA, tmpByte)
                 g_offset += g_Cunt
                 g_Poffset = g_offset
@@ -293,9 +289,8 @@ Partial Public Class MainForm
             Case FirmeUpdare_State.FW_WriteSaleDate
                 If ForceUpdateSaleDate = True Then
                     g_UpdateSaleDateRSP = False
-                    Dim tmpRSP_Date(60) As Byte
                     ' Sends the 4 bytes of NowDate in the machine's byte order.
-                    tmpRSP_Date = BitConverter.GetBytes(NowDate)
+                    Dim tmpRSP_Date() As Byte = BitConverter.GetBytes(NowDate)
                     g_USB.WriteData(EP_Def.CMD_UPDATE_SaleDate, tmpRSP_Date)
                     g_Timer1 = Now
                     g_FimeUpdate_ST = FirmeUpdare_State.FW_Wait_SaleRSP

@@ -1,11 +1,6 @@
 Imports WeldaRio.Vendor_Typedefine
-Imports WeldaRio.APPLE_Typedefine
-Imports WeldaRio.Converter
 Imports WeldaRio.Adapter_TypeDefine
-Imports WeldaRio.Language_Defines
-Imports WeldaRio.CABLE_Typedefine
 Imports WeldaRio.EngineeringCode_Define
-Imports WeldaRio.FormulationDefine
 Partial Public Class MainForm
     Inherits Form
 
@@ -315,7 +310,7 @@ Partial Public Class MainForm
         Dim tmp_TPD_OpenVolt As Single
         Dim tmp_TPD_LoadCurr As Single
         ' MF001 has no load data, so only the open voltage is shown.
-        Select Case Me.SW_ConnectDeviece
+        Select Case SW_ConnectDeviece
             Case ConnectDevice.MF001
                 Me.TB_OpenVolt.Text = String.Format("{0:0.00} V", OpenVolt)
                 Me.TB_LoadVolt.Text = ""
@@ -438,7 +433,7 @@ Partial Public Class MainForm
         Else
             Me.SetAdapterScore(Me.AD_INFO.Score)
         End If
-        Select Case Me.SW_ConnectDeviece
+        Select Case SW_ConnectDeviece
             Case ConnectDevice.MF001
                 Me.TB_IntRes.Text = ""
                 Me.TB_OutputPower_Watt.Text = ""
@@ -570,10 +565,10 @@ Partial Public Class MainForm
             Me.TB_IDSN.Text = Me.C_INFO.SN
             ' Hex, upper case, padded to at least two digits: 5 becomes "05" and 0x2B becomes
             ' "2B".
-            Me.TB_VID.Text = Convert.ToString(Me.C_INFO.obj.VID, 16).ToString.PadLeft(2, "0").ToUpper
-            Me.TB_PID.Text = Convert.ToString(Me.C_INFO.obj.PID, 16).ToString.PadLeft(2, "0").ToUpper
-            Me.TB_REV.Text = Convert.ToString(Me.C_INFO.obj.REV, 16).ToString.PadLeft(2, "0").ToUpper
-            Me.TB_AV.Text = Convert.ToString(Me.C_INFO.obj.AV, 16).ToString.PadLeft(2, "0").ToUpper
+            Me.TB_VID.Text = Convert.ToString(Me.C_INFO.obj.VID, 16).PadLeft(2, "0").ToUpper
+            Me.TB_PID.Text = Convert.ToString(Me.C_INFO.obj.PID, 16).PadLeft(2, "0").ToUpper
+            Me.TB_REV.Text = Convert.ToString(Me.C_INFO.obj.REV, 16).PadLeft(2, "0").ToUpper
+            Me.TB_AV.Text = Convert.ToString(Me.C_INFO.obj.AV, 16).PadLeft(2, "0").ToUpper
 
             TB_ProductCode.Text = C_INFO.CIPH2
 

@@ -148,8 +148,8 @@ Partial Public Class MainForm
         Try
             BrowserSetting(WebBrowser1, False)
             If PlugIN_Flag = ConnectType.CST_APROM Then
-                ' Command 255 is sent only while the device is connected in APROM.
-                g_USB.WriteData(255, Nothing)
+                ' Connect_OFF is sent only while the device is connected in APROM.
+                g_USB.WriteData(CMD.Connect_OFF, Nothing)
             End If
         Catch ex As Exception
             Debug.Print(ex.ToString)

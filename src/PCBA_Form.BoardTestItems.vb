@@ -133,12 +133,12 @@ Partial Public Class PCBA_Form
     End Sub
 
     Private Sub PCBA_PromptText(ByVal Idx As Integer, Optional ByVal TestSide As Byte = 0)
-        ' Indices above 18 leave the prompt unchanged.
-        If Idx > 18 Then Exit Sub
+        ' Indices above TestDone leave the prompt unchanged.
+        If Idx > PCBA_PROMPT.TestDone Then Exit Sub
         Select Case Idx
-            ' Prompts 12 and 16 add a side tag: TestSide 0 gives the right-side tag, any other
-            ' value the lower one.
-            Case 12, 16
+            ' The two prompts for a C load add a side tag: TestSide 0 gives the right-side tag,
+            ' any other value the lower one.
+            Case PCBA_PROMPT.Charge_CtoCPlugIn, PCBA_PROMPT.Charge_LtoCPlugIn
                 If TestSide = 0 Then
                     LB_Prompt_Text.Text = PLUG_PROMPT_STR(Idx) + "[右]"
                 Else

@@ -445,45 +445,45 @@ Partial Public Class PCBA_Form
         ' array.
         Dim DataList As USB_Data = WeldaRio.StructureConverter.FromByte(Of USB_Data)(RBuf)
         Select Case DataList.Data(0)
-            Case 2
+            Case PCBA_TEST_STATE.PCBA_PIN_SHORT_GND_TEST
                 PCBA_PIN_SHORT_GND_TEST(DataList.Data)
-            Case 3
+            Case PCBA_TEST_STATE.PCBA_PIN_SHORT_VDD_TEST
                 PCBA_PIN_SHORT_VDD_TEST(DataList.Data)
-            Case 4
+            Case PCBA_TEST_STATE.PCBA_ID_TEST
                 PCBA_ID_TEST(DataList.Data)
-            Case 5
+            Case PCBA_TEST_STATE.PCBA_FLASH_TEST
                 PCBA_FLASH_TEST(DataList.Data)
-            Case 6
+            Case PCBA_TEST_STATE.PCBA_INA226_TPA626_TEST
                 PCBA_INA226_TPA626_TEST(DataList.Data)
-            Case 7
+            Case PCBA_TEST_STATE.PCBA_FUSB302_TEST
                 PCBA_FUSB302_TEST(DataList.Data)
-            Case 8
+            Case PCBA_TEST_STATE.PCBA_AZAW2211F_U7_TEST
                 PCBA_AZAW2211F_U7_TEST(DataList.Data)
-            Case 9
+            Case PCBA_TEST_STATE.PCBA_AZAW2211F_U11_TEST
                 PCBA_AZAW2211F_U11_TEST(DataList.Data)
-            Case 10
+            Case PCBA_TEST_STATE.PCBA_OTHER_TEST
                 PCBA_OTHER_TEST(DataList.Data)
-            Case 11
+            Case PCBA_TEST_STATE.PCBA_SHORT_TEST
                 PCBA_SHORT_TEST(DataList.Data)
-            Case 13
+            Case PCBA_TEST_STATE.PCBA_BTN_TEST
                 PCBA_BTN_TEST(DataList.Data)
-            Case 16
+            Case PCBA_TEST_STATE.PCBA_CABLE_CONN_TEST
                 PCBA_CABLE_CONN_TEST(DataList.Data)
-            Case 19
+            Case PCBA_TEST_STATE.PCBA_AD_TYPEC_TEST
                 PCBA_AD_TYPEC_TEST(DataList.Data)
-            Case 22
+            Case PCBA_TEST_STATE.PCBA_AD_LIGHTNING_TEST
                 PCBA_AD_LIGHTNING_TEST(DataList.Data)
-            Case 26
+            Case PCBA_TEST_STATE.PCBA_INA_C_IN_AOUT_TEST
                 PCBA_INA_C_IN_AOUT_TEST(DataList.Data)
-            Case 31
+            Case PCBA_TEST_STATE.PCBA_INA_C_IN_COUT_TEST_5V
                 PCBA_INA_C_IN_COUT_TEST_5V(DataList.Data)
-            Case 32
+            Case PCBA_TEST_STATE.PCBA_INA_C_IN_COUT_TEST_9V
                 PCBA_INA_C_IN_COUT_TEST_9V(DataList.Data)
-            Case 37
+            Case PCBA_TEST_STATE.PCBA_INA_L_IN_AOUT_TEST
                 PCBA_INA_L_IN_AOUT_TEST(DataList.Data)
-            Case 42
+            Case PCBA_TEST_STATE.PCBA_INA_L_IN_COUT_TEST_5V
                 PCBA_INA_L_IN_COUT_TEST_5V(DataList.Data)
-            Case 43
+            Case PCBA_TEST_STATE.PCBA_INA_L_IN_COUT_TEST_9V
                 PCBA_INA_L_IN_COUT_TEST_9V(DataList.Data)
         End Select
     End Sub
@@ -514,8 +514,8 @@ Partial Public Class PCBA_Form
     End Sub
 
     ''' <summary>
-    ''' One handler serves every skip button. The fixture is told with command 237 and a single step
-    ''' byte.
+    ''' One handler serves every skip button. The fixture is told with SEND_PCBA_TEST_SKIP and a single
+    ''' step byte.
     ''' </summary>
     Private Sub BTN_TEST_BK_Click_Event(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_SHT_CABLE_BK.Click,
                                                                                                 BTN_TEST_BK.Click,
@@ -535,40 +535,37 @@ Partial Public Class PCBA_Form
         ' doing nothing.
         Select Case BTN_.Name
             Case "BTN_TEST_BK"
-                ' Sends 13, the same code as the button-test result, and clears no labels.
-                MainForm.g_USB.WriteData(237, New Byte() {13})
+                ' Clears no labels.
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_BTN_TEST})
             Case "BTN_SHT_CABLE_BK"
-                MainForm.g_USB.WriteData(237, New Byte() {16})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_CABLE_CONN_TEST})
                 PCBA_CABLE_CONN_TEST_SKIP()
             Case "AD_TEST_C_BK"
-                MainForm.g_USB.WriteData(237, New Byte() {19})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_AD_TYPEC_TEST})
                 PCBA_AD_TYPEC_TEST_SKIP()
             Case "AD_TEST_L_BK"
-                MainForm.g_USB.WriteData(237, New Byte() {22})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_AD_LIGHTNING_TEST})
                 PCBA_AD_LIGHTNING_TEST_SKIP()
             Case "BTN_INA_C_A_BK"
-                ' Sends 25, one below result code 26 for the same step.
-                MainForm.g_USB.WriteData(237, New Byte() {25})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_C_IN_AOUT_WT_PLUGIN})
                 PCBA_INA_C_IN_AOUT_TEST_SKIP()
             Case "BTN_R_INA_C_C_BK"
-                ' The R and D buttons both send 30, so the fixture gets the same message for
+                ' The R and D buttons send the same step, so the fixture gets the same message for
                 ' either. Only the cleared labels differ.
-                MainForm.g_USB.WriteData(237, New Byte() {30})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_C_IN_COUT_WT_PLUGIN})
                 PCBA_INA_C_IN_COUT_TEST_R_SKIP()
             Case "BTN_D_INA_C_C_BK"
-                ' 30 is one below the result codes 31 and 32.
-                MainForm.g_USB.WriteData(237, New Byte() {30})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_C_IN_COUT_WT_PLUGIN})
                 PCBA_INA_C_IN_COUT_TEST_D_SKIP()
             Case "BTN_INA_L_A_BK"
-                ' Sends 36, one below result code 37.
-                MainForm.g_USB.WriteData(237, New Byte() {36})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_L_IN_AOUT_WT_PLUGIN})
                 PCBA_INA_L_IN_AOUT_TEST_SKIP()
             Case "BTN_R_INA_L_C_BK"
-                ' The R and D buttons both send 41, one below the result codes 42 and 43.
-                MainForm.g_USB.WriteData(237, New Byte() {41})
+                ' The R and D buttons send the same step.
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_L_IN_COUT_WT_PLUGIN})
                 PCBA_INA_L_IN_COUT_TEST_R_SKIP()
             Case "BTN_D_INA_L_C_BK"
-                MainForm.g_USB.WriteData(237, New Byte() {41})
+                MainForm.g_USB.WriteData(CMD.SEND_PCBA_TEST_SKIP, New Byte() {PCBA_TEST_STATE.PCBA_INA_L_IN_COUT_WT_PLUGIN})
                 PCBA_INA_L_IN_COUT_TEST_D_SKIP()
         End Select
 

@@ -40,7 +40,7 @@ Public Class VenCheckForm
     Private Sub CB_AdapterInit()
         ' CB_Adapter and CB_ER_Adapter get the same entries in enum order, so an index in either
         ' one maps to the same vendor.
-        For i As Vendor_Typedefine.AD_Vendor = Vendor_Typedefine.AD_Vendor.AD_Vendor_APPLE_18W To 9
+        For i As Vendor_Typedefine.AD_Vendor = Vendor_Typedefine.AD_Vendor.AD_Vendor_APPLE_18W To Vendor_Typedefine.AD_Vendor.AD_Vendor_APPLE_35W
             CB_Adapter.Items.Add(i.GetEnumDescription)
             CB_ER_Adapter.Items.Add(i.GetEnumDescription)
         Next
