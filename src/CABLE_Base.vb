@@ -61,7 +61,7 @@ Public Class CABLE_INFO_OBJ
     Public Property CIPH1 As String
     Public Property CIPH2 As String
     Public Property CIPH3 As String
-    Public Sub d()
+    Public Sub Clear()
         obj = Nothing
 
 

@@ -81,46 +81,46 @@ Public Class PD_Listener
             ' case leave the message type cell empty.
             If HEADER_CNT <> 0 Then
                 Select Case HEADER_TYPE
-                    Case 3
+                    Case PD_Code.pd_data_msg_type.PD_DATA_BIST
                         PD_TXT = "DATA_BIST"
-                    Case 2
+                    Case PD_Code.pd_data_msg_type.PD_DATA_REQUEST
                         PD_TXT = "DATA_REQUEST"
-                    Case 4
+                    Case PD_Code.pd_data_msg_type.PD_DATA_SINK_CAP
                         PD_TXT = "DATA_SINK_CAP"
-                    Case 1
+                    Case PD_Code.pd_data_msg_type.PD_DATA_SOURCE_CAP
                         PD_TXT = "DATA_SOURCE_CAP"
-                    Case 15
+                    Case PD_Code.pd_data_msg_type.PD_DATA_VENDOR_DEF
                         PD_TXT = "DATA_VENDOR_DEF"
                     Case 5, 6, 7, 8, 9, 10, 11, 12, 13, 14
                         '保留
                 End Select
             Else
                 Select Case HEADER_TYPE
-                    Case 1
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_GOOD_CRC
                         PD_TXT = "CTRL_GOOD_CRC"
-                    Case 2
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_GOTO_MIN
                         PD_TXT = "CTRL_GOTO_MIN"
-                    Case 3
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_ACCEPT
                         PD_TXT = "CTRL_ACCEPT"
-                    Case 4
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_REJECT
                         PD_TXT = "CTRL_REJECT"
-                    Case 5
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_PING
                         PD_TXT = "CTRL_PING"
-                    Case 6
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_PS_RDY
                         PD_TXT = "CTRL_PS_RDY"
-                    Case 7
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_GET_SOURCE_CAP
                         PD_TXT = "CTRL_GET_SOURCE_CAP"
-                    Case 8
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_GET_SINK_CAP
                         PD_TXT = "CTRL_GET_SINK_CAP"
-                    Case 9
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_DR_SWAP
                         PD_TXT = "CTRL_DR_SWAP"
-                    Case 10
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_PR_SWAP
                         PD_TXT = "CTRL_PR_SWAP"
-                    Case 11
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_VCONN_SWAP
                         PD_TXT = "CTRL_VCONN_SWAP"
-                    Case 12
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_WAIT
                         PD_TXT = "CTRL_WAIT"
-                    Case 13
+                    Case PD_Code.pd_ctrl_msg_type.PD_CTRL_SOFT_RESET
                         PD_TXT = "CTRL_SOFT_RESET"
                 End Select
             End If
