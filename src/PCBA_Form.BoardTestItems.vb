@@ -77,7 +77,7 @@ Partial Public Class PCBA_Form
 
         For i = 0 To 15
             LB_ADC_VDD(i) = New Label
-            LB_ADC_VDD(i).Name = "LB_ADC_GND_" & i
+            LB_ADC_VDD(i).Name = "LB_ADC_VDD_" & i
             LB_ADC_VDD(i).Text = "N / A"
 
             Dim StartX As Int16 = 25 + (i Mod 5) * 70
